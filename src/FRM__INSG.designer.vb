@@ -1,0 +1,41 @@
+Partial Class FRM__INSG
+    Inherits SytaVan.FRM__CHIL
+    Public WithEvents ckTb_mod_7 As NTSCheckBox
+    Public WithEvents ckTb_mod_6 As NTSCheckBox
+    Public WithEvents ckTb_mod_5 As NTSCheckBox
+    Public WithEvents ckTb_mod_4 As NTSCheckBox
+    Public WithEvents ckTb_mod_3 As NTSCheckBox
+    Public WithEvents ckTb_mod_2 As NTSCheckBox
+    Public WithEvents ckTb_mod_1 As NTSCheckBox
+    Public WithEvents pnPag2 As NTSPanel
+    Public WithEvents pnPag2Right As NTSPanel
+    Public WithEvents ckTb_mod4_15 As NTSCheckBox
+    Public WithEvents ckTb_mod4_14 As NTSCheckBox
+    Public WithEvents ckTb_mod4_13 As NTSCheckBox
+    Public WithEvents ckTb_mod4_12 As NTSCheckBox
+    Public WithEvents ckTb_mod4_11 As NTSCheckBox
+    Public WithEvents ckTb_mod4_10 As NTSCheckBox
+    Public WithEvents ckTb_mod4_9 As NTSCheckBox
+    Public WithEvents ckTb_mod4_8 As NTSCheckBox
+    Public WithEvents ckTb_mod4_7 As NTSCheckBox
+    Public WithEvents ckTb_mod4_6 As NTSCheckBox
+    Public WithEvents pnPag2Center As NTSPanel
+    Public WithEvents ckTb_mod4_5 As NTSCheckBox
+    Public WithEvents ckTb_mod4_4 As NTSCheckBox
+    Public WithEvents ckTb_mod4_3 As NTSCheckBox
+    Public WithEvents ckTb_mod4_2 As NTSCheckBox
+    Public WithEvents ckTb_mod4_1 As NTSCheckBox
+    Public WithEvents ckTb_mod3_15 As NTSCheckBox
+    Public WithEvents ckTb_mod3_14 As NTSCheckBox
+    Public WithEvents ckTb_mod3_13 As NTSCheckBox
+    Public WithEvents ckTb_mod3_12 As NTSCheckBox
+    Public WithEvents ckTb_mod3_11 As NTSCheckBox
+    Public WithEvents pnPag2Left As NTSPanel
+    Public WithEvents ckTb_mod3_10 As NTSCheckBox
+    Public WithEvents ckTb_mod3_9 As NTSCheckBox
+    Public WithEvents ckTb_mod3_8 As NTSCheckBox
+    Public WithEvents ckTb_mod3_7 As NTSCheckBox
+    Public WithEvents ckTb_mod3_6 As NTSCheckBox
+    Public WithEvents ckTb_mod3_5 As NTSCheckBox
+    Public WithEvents ckTb_mod3_4 As NTSCheckBox
+End Class
