@@ -452,7 +452,7 @@ Partial Public Class FRM__INSG
 
   End Sub
 
-  Public Overridable Sub ckTb_modsup_19_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modsup_19.Click
+  Public Overridable Sub ckTb_modsup_19_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modsup_19.CheckedChanged
     Try
       ColoraCheckBox()
 

@@ -72,59 +72,59 @@ Partial Public Class FRM__INSG
     End Function
 
 
-    Public WithEvents cbSc6 As SytaVan.SOLNONEXComboBox
+    Public WithEvents cbSc6 As SytaVan.NTSComboBox
 
-    Public WithEvents cbSc5 As SytaVan.SOLNONEXComboBox
+    Public WithEvents cbSc5 As SytaVan.NTSComboBox
 
-    Public WithEvents cbSc4 As SytaVan.SOLNONEXComboBox
+    Public WithEvents cbSc4 As SytaVan.NTSComboBox
 
-    Public WithEvents cbSc3 As SytaVan.SOLNONEXComboBox
+    Public WithEvents cbSc3 As SytaVan.NTSComboBox
 
-    Public WithEvents cbSc2 As SytaVan.SOLNONEXComboBox
+    Public WithEvents cbSc2 As SytaVan.NTSComboBox
 
-    Public WithEvents cbSc1 As SytaVan.SOLNONEXComboBox
+    Public WithEvents cbSc1 As SytaVan.NTSComboBox
 
-    Public WithEvents ckSc6 As SytaVan.SOLNONEXCheckBox
+    Public WithEvents ckSc6 As SytaVan.NTSCheckBox
 
-    Public WithEvents ckSc5 As SytaVan.SOLNONEXCheckBox
+    Public WithEvents ckSc5 As SytaVan.NTSCheckBox
 
-    Public WithEvents ckSc4 As SytaVan.SOLNONEXCheckBox
+    Public WithEvents ckSc4 As SytaVan.NTSCheckBox
 
-    Public WithEvents ckSc3 As SytaVan.SOLNONEXCheckBox
+    Public WithEvents ckSc3 As SytaVan.NTSCheckBox
 
-    Public WithEvents ckSc2 As SytaVan.SOLNONEXCheckBox
+    Public WithEvents ckSc2 As SytaVan.NTSCheckBox
 
-    Public WithEvents ckSc1 As SytaVan.SOLNONEXCheckBox
+    Public WithEvents ckSc1 As SytaVan.NTSCheckBox
 
-    Public WithEvents lbPrior As SytaVan.SOLNONEXLabel
+    Public WithEvents lbPrior As SytaVan.NTSLabel
 
-    Public WithEvents cbScPrior As SytaVan.SOLNONEXComboBox
+    Public WithEvents cbScPrior As SytaVan.NTSComboBox
 
-    Public WithEvents ckSconti As SytaVan.SOLNONEXCheckBox
+    Public WithEvents ckSconti As SytaVan.NTSCheckBox
 
-    Public WithEvents ckSconClCliDaList As SytaVan.SOLNONEXCheckBox
-    Public WithEvents ckSconSpecNoCum As SytaVan.SOLNONEXCheckBox
+    Public WithEvents ckSconClCliDaList As SytaVan.NTSCheckBox
+    Public WithEvents ckSconSpecNoCum As SytaVan.NTSCheckBox
 
-    Public WithEvents lbSc1 As SytaVan.SOLNONEXLabel
+    Public WithEvents lbSc1 As SytaVan.NTSLabel
 
-    Public WithEvents lbSc6 As SytaVan.SOLNONEXLabel
+    Public WithEvents lbSc6 As SytaVan.NTSLabel
 
-    Public WithEvents lbSc5 As SytaVan.SOLNONEXLabel
+    Public WithEvents lbSc5 As SytaVan.NTSLabel
 
-    Public WithEvents lbSc4 As SytaVan.SOLNONEXLabel
+    Public WithEvents lbSc4 As SytaVan.NTSLabel
 
-    Public WithEvents lbSc3 As SytaVan.SOLNONEXLabel
+    Public WithEvents lbSc3 As SytaVan.NTSLabel
 
-    Public WithEvents lbSc2 As SytaVan.SOLNONEXLabel
+    Public WithEvents lbSc2 As SytaVan.NTSLabel
 
-    Public WithEvents ckSconGenex As SytaVan.SOLNONEXCheckBox
+    Public WithEvents ckSconGenex As SytaVan.NTSCheckBox
 
-    Public WithEvents SolnonexLabel1 As SytaVan.SOLNONEXLabel
+    Public WithEvents SolnonexLabel1 As SytaVan.NTSLabel
 
-    Public WithEvents edTb_maxlencodart As SytaVan.SOLNONEXTextBoxNum
+    Public WithEvents edTb_maxlencodart As SytaVan.NTSTextBoxNum
 
-    Public WithEvents lbTb_maxlencodart As SytaVan.SOLNONEXLabel
+    Public WithEvents lbTb_maxlencodart As SytaVan.NTSLabel
 
-    Public WithEvents tlbEsci As SytaVan.SOLNONEXBarButtonItem
+    Public WithEvents tlbEsci As SytaVan.NTSBarButtonItem
 
 End Class

@@ -1,0 +1,41 @@
+#!/usr/bin/env bash
+# Installs what a fresh machine lacks, starts PostgreSQL on 127.0.0.1, creates the databases from
+# src/SytaVan.sql and builds. Then:  bash run.sh test          runs the tests under Xvfb
+#                                    bash run.sh start [DITTA]  starts the program
+set -euo pipefail
+cd "$(dirname "$0")"
+need=()
+for p in mono-devel libmono-system-windows-forms4.0-cil xvfb postgresql; do
+  dpkg -s "$p" >/dev/null 2>&1 || need+=("$p")
+done
+if [ ${#need[@]} -gt 0 ]; then
+  apt-get update -qq
+  DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
+fi
+ver=$(ls /usr/lib/postgresql | sort -n | tail -1)
+pg_lsclusters -h | grep -q "^$ver main" || pg_createcluster "$ver" main >/dev/null
+pg_ctlcluster "$ver" main start 2>/dev/null || true
+until pg_isready -q -h 127.0.0.1; do sleep 1; done
+su postgres -c "psql -q -tc \"SELECT 1 FROM pg_roles WHERE rolname = 'sytavan'\"" | grep -q 1 ||
+  su postgres -c "psql -q -c \"CREATE ROLE sytavan LOGIN PASSWORD 'sytavan'\""
+mkdb() {
+  if [ "${2:-}" = fresh ]; then su postgres -c "dropdb --if-exists $1"; fi
+  if ! su postgres -c "psql -lqt" | cut -d'|' -f1 | grep -qw "$1"; then
+    su postgres -c "createdb -O sytavan $1"
+    PGPASSWORD=sytavan psql -q -h 127.0.0.1 -U sytavan -d "$1" -v ON_ERROR_STOP=1 -f src/SytaVan.sql
+  fi
+}
+export MONO_IOMAP=all
+pgrep -x Xvfb >/dev/null || { Xvfb :99 -screen 0 1024x768x24 >/dev/null 2>&1 & sleep 1; }
+export DISPLAY=${DISPLAY:-:99}
+case "${1:-test}" in
+  test)
+    mkdb sytavan_test fresh
+    dotnet test tests/SytaVan.Tests.vbproj
+    ;;
+  start)
+    mkdb sytavan
+    dotnet build -nologo -v q src/SytaVan.vbproj
+    mono src/bin/Debug/net48/SytaVan.exe "${2:-}"
+    ;;
+esac

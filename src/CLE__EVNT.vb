@@ -1,0 +1,5 @@
+''' <summary>
+''' Controlli condivisi tra form (Init).
+''' </summary>
+Public Class CLE__EVNT
+End Class

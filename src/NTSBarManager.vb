@@ -1,0 +1,6 @@
+''' <summary>
+''' Gestore della barra strumenti della form.
+''' </summary>
+Public Class NTSBarManager
+    Inherits DevExpress.XtraBars.BarManager
+End Class

@@ -1,0 +1,25 @@
+''' <summary>
+''' Casella di spunta legata a un campo del database: il campo vale NTSCheckValue quando la casella
+''' è spuntata e NTSUnCheckValue quando non lo è.
+''' </summary>
+Public Class NTSCheckBox
+    Inherits DevExpress.XtraEditors.CheckEdit
+
+#Region "Proprietà"
+    Public Property NTSCheckValue As String = "S"
+    Public Property NTSUnCheckValue As String = "N"
+    Public ReadOnly Property NTSText As New NTSCampoDb
+    ''' <summary>Descrizione del campo per messaggi e regole (non è la didascalia).</summary>
+    Public Property NTSDescrizione As String = ""
+#End Region
+
+    Public Class NTSCampoDb
+        Public Property NTSdbField As String = ""
+    End Class
+
+    Public Overridable Sub SOLNONEXSetParam(ByVal oMenu As CLE__MENU, ByVal strDescrizione As String, ByVal strCheckValue As String, ByVal strUnCheckValue As String)
+        NTSDescrizione = strDescrizione
+        NTSCheckValue = strCheckValue
+        NTSUnCheckValue = strUnCheckValue
+    End Sub
+End Class
