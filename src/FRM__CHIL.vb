@@ -56,13 +56,17 @@ Public Class FRM__CHIL
 #End Region
 
 #Region "Guida"
-    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
-        If keyData = Keys.F1 Then
+    Public Sub New()
+        KeyPreview = True
+    End Sub
+
+    Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+        If e.KeyData = Keys.F1 Then
             MostraGuida()
-            Return True
+            e.Handled = True
         End If
-        Return MyBase.ProcessCmdKey(msg, keyData)
-    End Function
+        MyBase.OnKeyDown(e)
+    End Sub
 
     ''' <summary>
     ''' Mostra la guida della form, dal file Help\nome form.txt della cartella di rete.

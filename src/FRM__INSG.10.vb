@@ -135,9 +135,9 @@ Partial Public Class FRM__INSG
    
     Public Overridable Sub tlbGuida_ItemClick(ByVal sender As Object,
               ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbGuida.ItemClick
-        ' The F1 keystroke goes to the active window, so help opens through the same path as
-        ' pressing the key.
-        SendKeys.SendWait("{F1}")
+        ' Help opens through the same path as pressing F1. A sent {F1} keystroke does not
+        ' arrive as F1 under Mono, so the path is called directly.
+        MostraGuida()
     End Sub
     Public Overridable Sub tlbEsci_ItemClick(ByVal sender As Object,
                                              ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbEsci.ItemClick

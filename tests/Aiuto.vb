@@ -1,0 +1,63 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Applicazione dei test: registra i messaggi e risponde alle domande con le risposte in coda.
+''' </summary>
+Public Class AppTest
+    Inherits CLE__APP
+
+    Public Messaggi As New List(Of String)
+    Public Risposte As New Queue(Of DialogResult)
+
+    Public Overrides Sub MsgBoxErr(ByVal strTesto As String)
+        Messaggi.Add(strTesto)
+    End Sub
+
+    Public Overrides Function MsgBoxInfoYesNo_DefYes(ByVal strTesto As String) As DialogResult
+        Messaggi.Add(strTesto)
+        Return Risposte.Dequeue()
+    End Function
+
+    Public Overrides Function MsgBoxInfoYesNo_DefNo(ByVal strTesto As String) As DialogResult
+        Messaggi.Add(strTesto)
+        Return Risposte.Dequeue()
+    End Function
+End Class
+
+Public Module Aiuto
+    ''' <summary>Apre la form per la ditta come la apre Sub Main.</summary>
+    Public Function ApriForm(ByVal strDitta As String, Optional ByVal oApp As AppTest = Nothing) As FRM__INSG
+        If oApp Is Nothing Then oApp = New AppTest
+        Dim frm As New FRM__INSG
+        Assert.True(frm.Init(CLS__MAIN.CreaMenu(oApp), New CLE__CLDP, strDitta))
+        frm.Show()
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    Public Function Esegui(ByVal strSql As String, ParamArray oParam() As Object) As Object
+        Using conn As New NpgsqlConnection(Configuration.ConfigurationManager.AppSettings("Connessione")), cmd As New NpgsqlCommand(strSql, conn)
+            conn.Open()
+            For i As Integer = 0 To oParam.Length - 1
+                cmd.Parameters.AddWithValue("p" & i.ToString, oParam(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Toglie dal database i dati della ditta.</summary>
+    Public Sub PulisciDitta(ByVal strDitta As String)
+        For Each strTabella As String In {"tabinsg", "artico", "artalt", "testmag", "testord", "scaden"}
+            Esegui("DELETE FROM " & strTabella & " WHERE codditt = @p0", strDitta)
+        Next
+    End Sub
+
+    ''' <summary>Scrive un valore in un campo come lo scrive l'utente, e lascia il campo.</summary>
+    Public Sub Scrivi(ByVal frm As FRM__INSG, ByVal ed As NTSTextBoxNum, ByVal strValore As String)
+        frm.tsInsg.SelectedTabPage = frm.NtsTabPage3
+        Application.DoEvents()
+        frm.ActiveControl = ed
+        ed.Text = strValore
+        frm.ValidaLastControl()
+    End Sub
+End Module
