@@ -84,11 +84,18 @@ Public Class CLE__INSG
     End Function
 
     ''' <summary>
-    ''' Annulla le modifiche non salvate.
+    ''' Annulla le modifiche non salvate rileggendo il record, così i controlli collegati mostrano
+    ''' di nuovo i valori salvati.
     ''' </summary>
     Public Overridable Function Ripristina(ByVal nPosizione As Integer, ByVal strFiltro As String) As Boolean
-        dsShared.Tables("TABINSG").RejectChanges()
-        Return True
+        Try
+            dsShared.Tables("TABINSG").Clear()
+            daInsg.Fill(dsShared, "TABINSG")
+            Return True
+        Catch ex As Exception
+            RaiseEvent RemoteEvent(Me, New IO.ErrorEventArgs(ex))
+            Return False
+        End Try
     End Function
 #End Region
 

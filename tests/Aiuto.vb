@@ -47,17 +47,29 @@ Public Module Aiuto
 
     ''' <summary>Toglie dal database i dati della ditta.</summary>
     Public Sub PulisciDitta(ByVal strDitta As String)
+        Esegui("DELETE FROM settingbus")
         For Each strTabella As String In {"tabinsg", "artico", "artalt", "testmag", "testord", "scaden"}
             Esegui("DELETE FROM " & strTabella & " WHERE codditt = @p0", strDitta)
         Next
     End Sub
 
-    ''' <summary>Scrive un valore in un campo come lo scrive l'utente, e lascia il campo.</summary>
+    ''' <summary>Spunta o toglie una casella come l'utente, sulla sua pagina.</summary>
+    Public Sub Spunta(ByVal frm As FRM__INSG, ByVal ck As NTSCheckBox, ByVal bValore As Boolean)
+        Dim ctrl As Control = ck
+        Do Until TypeOf ctrl Is TabPage
+            ctrl = ctrl.Parent
+        Loop
+        frm.tsInsg.SelectedTab = CType(ctrl, TabPage)
+        Application.DoEvents()
+        ck.Checked = bValore
+    End Sub
+
+    ''' <summary>Scrive un valore in un campo come lo scrive l'utente, e passa al campo successivo.</summary>
     Public Sub Scrivi(ByVal frm As FRM__INSG, ByVal ed As NTSTextBoxNum, ByVal strValore As String)
         frm.tsInsg.SelectedTabPage = frm.NtsTabPage3
         Application.DoEvents()
         frm.ActiveControl = ed
         ed.Text = strValore
-        frm.ValidaLastControl()
+        frm.ActiveControl = frm.cbTb_opz_1
     End Sub
 End Module

@@ -208,6 +208,8 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             DropDownStyle = ComboBoxStyle.DropDownList
             Properties = New ComboBoxEditProperties(Me)
+            ' Each combo keeps its own selection, even when several share one list.
+            BindingContext = New BindingContext()
         End Sub
     End Class
 
