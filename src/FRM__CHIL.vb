@@ -42,7 +42,9 @@ Public Class FRM__CHIL
     ''' è a video.
     ''' </summary>
     Public Overridable Sub ValidaLastControl()
-        Me.Validate()
+        ' Lasciare il controllo attivo lo valida (ContainerControl.Validate manca sotto Mono).
+        Dim ctrlAttivo As Control = Me.ActiveControl
+        If ctrlAttivo IsNot Nothing AndAlso Me.SelectNextControl(ctrlAttivo, True, True, True, True) Then Me.ActiveControl = ctrlAttivo
         For Each ctrl As Control In CLN__STD.NTSTuttiControlli(Me)
             For Each b As Binding In ctrl.DataBindings
                 b.BindingManagerBase.EndCurrentEdit()

@@ -64,12 +64,12 @@ Public Module Aiuto
         ck.Checked = bValore
     End Sub
 
-    ''' <summary>Scrive un valore in un campo come lo scrive l'utente, e passa al campo successivo.</summary>
-    Public Sub Scrivi(ByVal frm As FRM__INSG, ByVal ed As NTSTextBoxNum, ByVal strValore As String)
+    ''' <summary>Scrive un valore in un campo come lo scrive l'utente, e passa al campo successivo (o vi resta).</summary>
+    Public Sub Scrivi(ByVal frm As FRM__INSG, ByVal ed As NTSTextBoxNum, ByVal strValore As String, Optional ByVal bPassaOltre As Boolean = True)
         frm.tsInsg.SelectedTabPage = frm.NtsTabPage3
         Application.DoEvents()
         frm.ActiveControl = ed
         ed.Text = strValore
-        frm.ActiveControl = frm.cbTb_opz_1
+        If bPassaOltre Then frm.ActiveControl = frm.cbTb_opz_1
     End Sub
 End Module

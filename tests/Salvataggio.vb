@@ -86,15 +86,16 @@ Public Class Salvataggio
     Public Sub LunghezzaSerieCambiataChiedeConferma()
         PulisciDitta("SERIE")
         Dim oApp As New AppTest
-        Dim frm As FRM__INSG = Apri("SERIE", oApp, DialogResult.No, DialogResult.Yes)
-        Scrivi(frm, frm.edTb_seriemaxlen, "2")
+        Dim frm As FRM__INSG = Apri("SERIE", oApp, DialogResult.Yes, DialogResult.No)
+        Scrivi(frm, frm.edTb_seriemaxlen, "2", False)
         Assert.True(frm.Salva())
         Assert.Contains("(da 1 a 2 caratteri)", oApp.Messaggi.Last)
-        Assert.Equal("1", Campo("SERIE", "tb_seriemaxlen"))
-        Assert.Equal("1", frm.edTb_seriemaxlen.Text)
-        Scrivi(frm, frm.edTb_seriemaxlen, "2")
-        Assert.True(frm.Salva())
         Assert.Equal("2", Campo("SERIE", "tb_seriemaxlen"))
+        Scrivi(frm, frm.edTb_seriemaxlen, "3")
+        Assert.True(frm.Salva())
+        Assert.Contains("(da 2 a 3 caratteri)", oApp.Messaggi.Last)
+        Assert.Equal("2", Campo("SERIE", "tb_seriemaxlen"))
+        Assert.Equal("2", frm.edTb_seriemaxlen.Text)
         frm.Close()
     End Sub
 
