@@ -26,8 +26,11 @@ mkdb() {
   fi
 }
 export MONO_IOMAP=all
-pgrep -x Xvfb >/dev/null || { Xvfb :99 -screen 0 1024x768x24 >/dev/null 2>&1 & sleep 1; }
-export DISPLAY=${DISPLAY:-:99}
+if [ -z "${DISPLAY:-}" ]; then
+  export DISPLAY=:99
+  [ -S /tmp/.X11-unix/X99 ] || { Xvfb :99 -screen 0 1024x768x24 >/dev/null 2>&1 & }
+  until [ -S /tmp/.X11-unix/X99 ]; do sleep 0.2; done
+fi
 case "${1:-test}" in
   test)
     mkdb sytavan_test fresh

@@ -16,6 +16,20 @@ Public Class Moduli
     End Sub
 
     <Fact>
+    Public Sub RipristinoTogliePureLAsteriscoDelModuloSupl19()
+        PulisciDitta("SUPL19")
+        Dim oApp As New AppTest
+        oApp.Risposte.Enqueue(DialogResult.Yes)
+        Dim frm As FRM__INSG = ApriForm("SUPL19", oApp)
+        Spunta(frm, frm.ckTb_modsup_19, True)
+        Assert.EndsWith(" *", frm.ckTb_modsup_19.Text)
+        frm.tlbRipristina.PerformClick()
+        Assert.False(frm.ckTb_modsup_19.Checked)
+        Assert.Equal("Bus4People Extented", frm.ckTb_modsup_19.Text)
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub TogliereModuliSupplementariTogliePagineSuplEExt()
         PulisciDitta("SUPL")
         Esegui("INSERT INTO tabinsg (codditt, tb_mod4_11, tb_modsup_3, tb_modsupext_5, tb_modptn_2) VALUES (@p0, 'S', 'S', 'S', 'S')", "SUPL")
