@@ -26,10 +26,17 @@ mkdb() {
   fi
 }
 export MONO_IOMAP=all
-if [ -z "${DISPLAY:-}" ]; then
-  export DISPLAY=:99
-  [ -S /tmp/.X11-unix/X99 ] || { Xvfb :99 -screen 0 1024x768x24 >/dev/null 2>&1 & }
-  until [ -S /tmp/.X11-unix/X99 ]; do sleep 0.2; done
+# The tests always get an Xvfb of their own; the program gets one when there is no display.
+# A lock left by an Xvfb that died keeps its number taken, so the first free number is used.
+if [ "${1:-test}" = test ] || [ -z "${DISPLAY:-}" ]; then
+  n=99
+  while [ -e /tmp/.X$n-lock ] || [ -e /tmp/.X11-unix/X$n ]; do n=$((n + 1)); done
+  Xvfb :$n -screen 0 1024x768x24 >/dev/null 2>&1 &
+  xvfb=$!
+  trap "kill $xvfb 2>/dev/null" EXIT
+  until [ -S /tmp/.X11-unix/X$n ]; do kill -0 $xvfb; sleep 0.2; done
+  export DISPLAY=:$n
+  echo "Xvfb on DISPLAY=:$n"
 fi
 case "${1:-test}" in
   test)
