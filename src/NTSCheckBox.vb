@@ -22,4 +22,14 @@ Public Class NTSCheckBox
         NTSCheckValue = strCheckValue
         NTSUnCheckValue = strUnCheckValue
     End Sub
+
+    ''' <summary>
+    ''' Scrive il nuovo valore nel record prima che i gestori di CheckedChanged della form lo leggano.
+    ''' </summary>
+    Protected Overrides Sub OnCheckedChanged(ByVal e As EventArgs)
+        For Each b As Binding In DataBindings
+            b.WriteValue()
+        Next
+        MyBase.OnCheckedChanged(e)
+    End Sub
 End Class

@@ -41,13 +41,13 @@ Public Class Moduli
         Assert.Equal("N", dr("tb_modsup_3"))
         Assert.Equal("N", dr("tb_modsupext_5"))
         Assert.Equal("S", dr("tb_modptn_2"))
-        Spunta(frm, frm.ckTb_mod4_11, True)
+        Assert.False(frm.ckTb_mod4_11.Checked)
         Assert.False(frm.ckTb_modsup_3.Checked)
         frm.tsInsg.SelectedTabPage = frm.NtsTabPage5
         Application.DoEvents()
         Assert.False(frm.ckTb_modsupext_5.Checked)
         Assert.True(frm.Salva())
-        Assert.Equal(1L, Esegui("SELECT COUNT(*) FROM tabinsg WHERE codditt = @p0 AND tb_modsup_3 = 'N' AND tb_modsupext_5 = 'N' AND tb_mod4_11 = 'S'", "SUPL"))
+        Assert.Equal(1L, Esegui("SELECT COUNT(*) FROM tabinsg WHERE codditt = @p0 AND tb_modsup_3 = 'N' AND tb_modsupext_5 = 'N' AND tb_mod4_11 = 'N'", "SUPL"))
         frm.Close()
     End Sub
 
@@ -55,15 +55,20 @@ Public Class Moduli
     Public Sub TogliereModuliPartnerTogliePaginePartnerEExt()
         PulisciDitta("PTN")
         Esegui("INSERT INTO tabinsg (codditt, tb_mod4_15, tb_modptn_2, tb_modptnext_4, tb_modsup_3) VALUES (@p0, 'S', 'S', 'S', 'S')", "PTN")
-        Dim frm As FRM__INSG = ApriForm("PTN")
+        Dim oApp As New AppTest
+        oApp.Risposte.Enqueue(DialogResult.Yes)
+        Dim frm As FRM__INSG = ApriForm("PTN", oApp)
         Spunta(frm, frm.ckTb_mod4_15, False)
         Dim dr As DataRow = frm.dsInsg.Tables("TABINSG").Rows(0)
         Assert.Equal("N", dr("tb_modptn_2"))
         Assert.Equal("N", dr("tb_modptnext_4"))
         Assert.Equal("S", dr("tb_modsup_3"))
+        Assert.False(frm.ckTb_mod4_15.Checked)
         frm.tsInsg.SelectedTabPage = frm.NtsTabPage6
         Application.DoEvents()
         Assert.False(frm.ckTb_modptn_2.Checked)
+        Assert.True(frm.Salva())
+        Assert.Equal(1L, Esegui("SELECT COUNT(*) FROM tabinsg WHERE codditt = @p0 AND tb_modptn_2 = 'N' AND tb_modptnext_4 = 'N' AND tb_mod4_15 = 'N'", "PTN"))
         frm.Close()
     End Sub
 
