@@ -5,12 +5,18 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 need=()
-for p in mono-devel libmono-system-windows-forms4.0-cil xvfb postgresql; do
+for p in mono-devel libmono-system-windows-forms4.0-cil xvfb postgresql fonts-wine; do
   dpkg -s "$p" >/dev/null 2>&1 || need+=("$p")
 done
 if [ ${#need[@]} -gt 0 ]; then
   apt-get update -qq
   DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
+fi
+# Tahoma, the forms' font: fonts-wine keeps it under share/wine, a folder fontconfig does not read.
+if [ "$(fc-match -f '%{family}' Tahoma)" != Tahoma ]; then
+  mkdir -p /usr/local/share/fonts
+  ln -sf /usr/share/wine/fonts/tahoma.ttf /usr/share/wine/fonts/tahomabd.ttf /usr/local/share/fonts/
+  fc-cache -f /usr/local/share/fonts
 fi
 ver=$(ls /usr/lib/postgresql | sort -n | tail -1)
 pg_lsclusters -h | grep -q "^$ver main" || pg_createcluster "$ver" main >/dev/null

@@ -60,6 +60,8 @@ Public Class FRM__CHIL
 #Region "Guida"
     Public Sub New()
         KeyPreview = True
+        ' Il carattere per cui sono disegnate le form (AutoScaleDimensions 6×13), preso da ogni controllo.
+        Font = New Font("Tahoma", 8.25!)
     End Sub
 
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
