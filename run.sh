@@ -34,10 +34,12 @@ mkdb() {
 export MONO_IOMAP=all
 # The tests always get an Xvfb of their own; the program gets one when there is no display.
 # A lock left by an Xvfb that died keeps its number taken, so the first free number is used.
+# -noreset: System.Drawing opens and closes a display of its own before WinForms opens one, and
+# an X server that resets when its last client leaves drops the connection that comes next.
 if [ "${1:-test}" = test ] || [ -z "${DISPLAY:-}" ]; then
   n=99
   while [ -e /tmp/.X$n-lock ] || [ -e /tmp/.X11-unix/X$n ]; do n=$((n + 1)); done
-  Xvfb :$n -screen 0 1024x768x24 >/dev/null 2>&1 &
+  Xvfb :$n -screen 0 1024x768x24 -noreset >/dev/null 2>&1 &
   xvfb=$!
   trap "kill $xvfb 2>/dev/null" EXIT
   until [ -S /tmp/.X11-unix/X$n ]; do kill -0 $xvfb; sleep 0.2; done
