@@ -58,10 +58,14 @@ Public Class FRM__CHIL
 #End Region
 
 #Region "Guida"
+    ' Il carattere per cui sono disegnate le form (AutoScaleDimensions 6×13), preso da ogni controllo.
+    ' Uno solo per tutte le form: sotto Mono un carattere rilasciato dal finalizzatore mentre si disegna
+    ' del testo rovina la memoria di libgdiplus.
+    Private Shared ReadOnly fntForm As New Font("Tahoma", 8.25!)
+
     Public Sub New()
         KeyPreview = True
-        ' Il carattere per cui sono disegnate le form (AutoScaleDimensions 6×13), preso da ogni controllo.
-        Font = New Font("Tahoma", 8.25!)
+        Font = fntForm
     End Sub
 
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)

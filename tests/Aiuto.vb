@@ -28,6 +28,9 @@ Public Module Aiuto
     ''' <summary>Apre la form per la ditta come la apre Sub Main.</summary>
     Public Function ApriForm(ByVal strDitta As String, Optional ByVal oApp As AppTest = Nothing) As FRM__INSG
         If oApp Is Nothing Then oApp = New AppTest
+        ' Sotto Mono i finalizzatori delle form già chiuse girano qui, non mentre la nuova form disegna.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Dim frm As New FRM__INSG
         Assert.True(frm.Init(CLS__MAIN.CreaMenu(oApp), New CLE__CLDP, strDitta))
         frm.Show()
