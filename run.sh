@@ -49,7 +49,9 @@ fi
 case "${1:-test}" in
   test)
     mkdb sytavan_test fresh
-    dotnet test tests/SytaVan.Tests.vbproj
+    # A nursery that the tests never fill: no collection starts while a form draws, so Mono's finalizer
+    # frees fonts only in the collection that ApriForm asks for, never beside pango (see FRM__CHIL).
+    MONO_GC_PARAMS=nursery-size=64m dotnet test tests/SytaVan.Tests.vbproj
     ;;
   start)
     mkdb sytavan
