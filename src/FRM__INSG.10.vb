@@ -25,8 +25,9 @@ Partial Public Class FRM__INSG
 #Region "Events Handlers"
     ''' <summary>
     ''' This loads the settings into the form, records the starting lengths for series and item
-    ''' codes, and shows the discount options from oApp.oGvar. Any exception is passed to GestError,
-    ''' and the form stays open with whatever had been set before the failure.
+    ''' codes, and shows the discount options from oApp.oGvar. When Apri fails, loading stops there.
+    ''' Any exception is passed to GestError, and the form stays open with whatever had been set
+    ''' before the failure.
     ''' </summary>
     Public Overridable Sub FRM__INSG_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -38,6 +39,7 @@ Partial Public Class FRM__INSG
             ' Apri fills the bound fields, so the lengths below must be read after it. Read any
             ' earlier, the baselines would not match the stored values.
             Dim canContinue As Boolean = Me.Apri
+            If Not canContinue Then Exit Sub
             nVecchiaLenSerie = NTSCInt(edTb_seriemaxlen.Text)
             nVecchiaLenCodart = NTSCInt(edTb_maxlencodart.Text)
             nSerieEsistente = nVecchiaLenSerie

@@ -302,6 +302,7 @@ Partial Public Class FRM__INSG
 
             If oCleInsg.Apri(DittaCorrente, dsInsg) = False Then
                 Me.Close()
+                Return False
             End If
 
             dcInsg.DataSource = dsInsg.Tables("TABINSG")
@@ -344,8 +345,8 @@ Partial Public Class FRM__INSG
             ColoraCheckBox()
             GctlSetRoules()
 
-            ' This is the only explicit return value. If an exception is caught, the function ends
-            ' without a Return and so gives the Boolean default, False.
+            ' A record that could not be opened returns False above. If an exception is caught, the
+            ' function ends without a Return and so gives the Boolean default, False.
             Return True
         Catch ex As Exception
             Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)

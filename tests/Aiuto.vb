@@ -25,14 +25,15 @@ Public Class AppTest
 End Class
 
 Public Module Aiuto
-    ''' <summary>Apre la form per la ditta come la apre Sub Main.</summary>
-    Public Function ApriForm(ByVal strDitta As String, Optional ByVal oApp As AppTest = Nothing) As FRM__INSG
+    ''' <summary>Apre la form per la ditta come la apre Sub Main; Prima agisce tra Init e apertura.</summary>
+    Public Function ApriForm(ByVal strDitta As String, Optional ByVal oApp As AppTest = Nothing, Optional ByVal Prima As Action(Of FRM__INSG) = Nothing) As FRM__INSG
         If oApp Is Nothing Then oApp = New AppTest
         ' Sotto Mono i finalizzatori delle form già chiuse girano qui, non mentre la nuova form disegna.
         GC.Collect()
         GC.WaitForPendingFinalizers()
         Dim frm As New FRM__INSG
         Assert.True(frm.Init(CLS__MAIN.CreaMenu(oApp), New CLE__CLDP, strDitta))
+        If Prima IsNot Nothing Then Prima(frm)
         frm.Show()
         Application.DoEvents()
         Return frm

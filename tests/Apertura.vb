@@ -26,6 +26,23 @@ Public Class Apertura
     End Sub
 
     <Fact>
+    Public Sub DatabaseIrraggiungibileUnSoloErroreENessunCaricamento()
+        Dim oApp As New AppTest
+        Dim frm As FRM__INSG = ApriForm("IRRAGG", oApp, Sub(f) f.oMenu.oCleComm.strConnessione &= ";Database=sytavan_manca")
+        Assert.Single(oApp.Messaggi)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RecordNonApribileChiudeLaFinestraSenzaAltro()
+        PulisciDitta("NONAPRE")
+        Dim oApp As New AppTest
+        Dim frm As FRM__INSG = ApriForm("NONAPRE", oApp, Sub(f) f.oCleInsg.Init(f.oApp, Nothing, New CLE__COMM(f.oMenu.oCleComm.strConnessione & ";Database=sytavan_manca"), "", False, "", ""))
+        Assert.Single(oApp.Messaggi)
+        Assert.True(frm.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub EsciChiudeLaFinestra()
         Dim frm As FRM__INSG = ApriForm("ESCI")
         frm.tlbEsci.PerformClick()
