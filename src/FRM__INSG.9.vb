@@ -203,6 +203,7 @@ Partial Public Class FRM__INSG
             Me.ckTb_modptn_6.SOLNONEXSetParam(Me.oMenu, "......................................", "S", "N")
             Me.ckTb_modptn_5.SOLNONEXSetParam(Me.oMenu, "......................................", "S", "N")
             Me.ckTb_modptn_4.SOLNONEXSetParam(Me.oMenu, "......................................", "S", "N")
+            Me.ckTb_modptn_3.SOLNONEXSetParam(Me.oMenu, "......................................", "S", "N")
             Me.ckTb_modptn_2.SOLNONEXSetParam(Me.oMenu, "......................................", "S", "N")
             Me.ckTb_modptn_1.SOLNONEXSetParam(Me.oMenu, "......................................", "S", "N")
 
