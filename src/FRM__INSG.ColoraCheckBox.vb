@@ -2,10 +2,8 @@ Imports System.Data.SqlClient
 Imports System.Math
 Imports System.io
 Imports SytaVan.CLN__STD
-Imports SytaVan.CLN__SQL
 Imports DevExpress.XtraEditors.Controls
 Imports SytaVan.CLE__INSG
-Imports SytaVan.CLE__INSG.STR__ALIQUOTE
 
 Partial Public Class FRM__INSG
     Inherits FRM__CHIL

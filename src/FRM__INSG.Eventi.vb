@@ -1,6 +1,4 @@
 Imports DevExpress.XtraEditors
-Imports DevExpress.XtraGrid
-Imports DevExpress.XtraLayout.Utils
 Imports SytaVan.CLN__STD
 Imports System.Windows.Forms
 Imports DevExpress.XtraBars
@@ -8,11 +6,6 @@ Imports DevExpress.XtraEditors.Repository
 Imports SytaVan.CLE__INSG
 Imports SytaVan.CLE__MENU
 Imports DevExpress.XtraEditors.Controls
-Imports DevExpress.XtraEditors.ViewInfo
-Imports SytaVan.CLN__CL
-Imports DevExpress.XtraGrid.Views.Grid
-Imports DevExpress.XtraGrid.Columns
-
 
 Partial Public Class FRM__INSG
     Inherits FRM__CHIL

@@ -2,8 +2,6 @@ Imports DevExpress.XtraBars
 Imports System.Data.SqlClient
 Imports DevExpress.XtraEditors
 Imports SytaVan.CLN__STD
-Imports SytaVan.CLN__STD.Enumeratori
-
 
 Partial Public Class FRM__INSG
   Inherits FRM__CHIL

@@ -1,28 +1,7 @@
-Imports BasicExcelWrapper
-
-Imports BasicExcelWrapper.Excel
-
-Imports BasicExcelWrapper.Evaluation
-
-Imports BasicExcelWrapper.Util
-
-Imports BasicExcelWrapper.ExcelEx
-
-Imports BasicExcelWrapper.UnitConv
-
-Imports DevExpress.Data.Filtering
-Imports DevExpress.Utils.Paint
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Repository
-Imports DevExpress.XtraBars.Docking
-Imports DevExpress.XtraGrid
-Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraEditors.Controls
-Imports DevExpress.XtraGrid.Columns
-
-
-Imports DevExpress.XtraReports.UI
 
 Imports SytaVan.CLN__STD
 

@@ -1,13 +1,10 @@
 Imports System.Reflection.FieldInfo
 Imports System.Runtime.Remoting
 Imports System.Runtime.Remoting.Channels
-Imports System.Runtime.Remoting.Channels.Tcp
 Imports SytaVan.CLN__STD
 Imports System.Data.SqlClient
 Imports DevExpress.XtraEditors
-Imports DevExpress.XtraLayout
 Imports DevExpress.XtraEditors.Repository
-
 
 Partial Public Class FRM__INSG
     Inherits FRM__CHIL

@@ -1,6 +1,5 @@
 #Region "Imports"
 Imports SytaVan.CLN__STD
-Imports SytaVan.CLN__STR
 Imports System.Windows.Forms
 #End Region
 

@@ -1,7 +1,5 @@
 Imports SytaVan.CLN__STD
-Imports SytaVan.CLS__STD
 Imports System.Data.SqlClient
-Imports SytaVan.CLS_MENUBAR.CLS__MENUBAR
 
 Partial Public Class FRM__INSG
     Inherits SytaVan.FRM__CHIL

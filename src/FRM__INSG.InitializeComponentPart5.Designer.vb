@@ -1,10 +1,7 @@
 Imports System.Data.SqlClient
 Imports SytaVan.CLN__STD
-Imports SytaVan.CLS__CPY
-Imports SytaVan.CLS__STD
 Imports System.Security.Cryptography
 Imports DevExpress.XtraEditors
-
 
 Partial Public Class FRM__INSG
 	Inherits FRM__CHIL

@@ -1,12 +1,7 @@
 Imports SytaVan.CLN__STD
 Imports System.Globalization.CultureInfo
 Imports System.Data.SqlClient
-Imports SytaVan.CLN__CHIL
-Imports SytaVan.CLS__MENU
-Imports SytaVan.CLN__INSG
 Imports SytaVan.CLS__ATTIVAZIONE
-Imports SytaVan.CLS_EXPORTDATA
-Imports SytaVan.CLS_MESSAGELOG
 
 Partial Public Class FRM__INSG
     Inherits FRM__CHIL

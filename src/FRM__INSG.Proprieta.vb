@@ -3,10 +3,7 @@ Imports System.Data.SqlTypes
 Imports System.ComponentModel
 
 Imports SytaVan.CLN__STD
-Imports SytaVan.CLE__LAYO
 Imports SytaVan.CLE__CLDP
-Imports SytaVan.CLN__STR
-Imports SytaVan.CLE__BASE
 
 Partial Public Class FRM__INSG
     Inherits FRM__CHIL

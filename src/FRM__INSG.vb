@@ -1,7 +1,5 @@
 Imports System.Data.SqlClient
 Imports System.Windows.Forms
-Imports SytaVan.NTSCInt
-Imports SytaVan.NTSCalc
 
 Partial Public Class FRM__INSG
     Inherits SytaVan.FRM__CHIL
