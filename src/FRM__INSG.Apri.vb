@@ -59,7 +59,7 @@ Partial Public Class FRM__INSG
         Catch ex As Exception
             ' The exception is reported through the suite's handler and not rethrown. A failed
             ' recolour does not undo the change to the checkbox.
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -70,7 +70,7 @@ Partial Public Class FRM__INSG
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     'Folder Pianificazione Modelli extraInsg
@@ -78,210 +78,210 @@ Partial Public Class FRM__INSG
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_2.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_3.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_4.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_5.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_6.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_7.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_8.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_9.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_10.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_11.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_12.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_13.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_14.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_15_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_15.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_16_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_16.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_17_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_17.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_18_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_18.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_19_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_19.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_20.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_21_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_21.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_22_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_22.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_23_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_23.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_24_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_24.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_25_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_25.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_26_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_26.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_27_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_27.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_28_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_28.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_29_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_29.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_modptnext_30_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_30.CheckedChanged
         Try
             ColoraCheckBox()
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 #End Region
@@ -349,7 +349,7 @@ Partial Public Class FRM__INSG
             ' function ends without a Return and so gives the Boolean default, False.
             Return True
         Catch ex As Exception
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         Finally
             bInLoad = False
         End Try
@@ -513,7 +513,7 @@ Partial Public Class FRM__INSG
         Catch ex As Exception
             ' Errors are logged and shown through the suite's handler and are not rethrown. Any
             ' labels already set stay in place.
-            Dim sErrore As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 

@@ -230,7 +230,7 @@ Partial Public Class FRM__INSG
         Catch ex As Exception
             ' An exception in any assignment above skips the binding call, so the form is left
             ' without data binding. GestError reports it, and the method then returns normally.
-            Dim msgErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub
@@ -277,7 +277,7 @@ Partial Public Class FRM__INSG
         Catch ex As Exception
             ' If building the rows fails, the combo keeps its previous source, because DataSource
             ' is assigned only after the table is complete.
-            Dim msgErr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
 
     End Sub

@@ -64,7 +64,7 @@ Partial Public Class FRM__INSG
             Call GctlSetRoules()
 
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -75,7 +75,7 @@ Partial Public Class FRM__INSG
         Try
             Call Salva()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -83,8 +83,7 @@ Partial Public Class FRM__INSG
     ''' oApp.oGvar.
     ''' </summary>
     Public Overridable Sub tlbRipristina_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles tlbRipristina.ItemClick
-        ' modalReturn is declared together with msr but is never assigned in this method.
-        Dim modalReturn As Boolean = False, msr As Windows.Forms.DialogResult
+        Dim msr As Windows.Forms.DialogResult
         Try
             ' This runs before the question, so it happens even when the user then answers No.
             ValidaLastControl()
@@ -124,7 +123,7 @@ Partial Public Class FRM__INSG
                 Case Windows.Forms.DialogResult.No
             End Select
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
    
@@ -139,7 +138,7 @@ Partial Public Class FRM__INSG
         Try
             Me.Close()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -148,7 +147,6 @@ Partial Public Class FRM__INSG
     ''' already in use. The field then goes back to the previous accepted length.
     ''' </summary>
     Public Overridable Sub edTb_seriemaxlen_ValidatedAndChanged(sender As Object, e As EventArgs) Handles edTb_seriemaxlen.ValidatedAndChanged
-        Dim strErr As String
         Try
             ' Only a shorter length needs checking: a longer one cannot conflict with series
             ' already stored. The comparison is against the last accepted value, not the value at
@@ -165,7 +163,7 @@ Partial Public Class FRM__INSG
             ' against 10 again.
             nVecchiaLenSerie = NTSCInt(edTb_seriemaxlen.Text)
         Catch ex As Exception
-            strErr = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -173,7 +171,6 @@ Partial Public Class FRM__INSG
     ''' already exist. The field then goes back to the previous accepted length.
     ''' </summary>
     Public Overridable Sub edTb_maxlencodart_ValidatedAndChanged(sender As Object, e As EventArgs) Handles edTb_maxlencodart.ValidatedAndChanged
-        Dim strErr As String
         Try
             ' This uses the same rule as the series length: only a shortening is checked against
             ' existing item codes. A longer or equal length is accepted without a query.
@@ -190,7 +187,7 @@ Partial Public Class FRM__INSG
             ' length that passed the check.
             nVecchiaLenCodart = NTSCInt(edTb_maxlencodart.Text)
         Catch ex As Exception
-            strErr = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     ''' <summary>
@@ -201,7 +198,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -209,21 +206,21 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_mod_3_CheckedChanged(sender As Object, e As EventArgs) Handles ckTb_mod_3.CheckedChanged
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
     Public Overridable Sub ckTb_mod_4_CheckedChanged(sender As Object, e As EventArgs) Handles ckTb_mod_4.CheckedChanged
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -231,7 +228,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -239,7 +236,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -247,7 +244,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -255,7 +252,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -263,7 +260,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -271,7 +268,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -279,7 +276,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -287,7 +284,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -295,7 +292,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -303,7 +300,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -311,7 +308,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -319,7 +316,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -327,7 +324,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -335,7 +332,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -343,7 +340,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -351,7 +348,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -359,7 +356,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -367,7 +364,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -375,7 +372,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -383,7 +380,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -391,7 +388,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -399,7 +396,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -407,7 +404,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -415,7 +412,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -423,7 +420,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -431,7 +428,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -439,7 +436,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -447,7 +444,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -455,7 +452,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -463,7 +460,7 @@ Partial Public Class FRM__INSG
         Try
             Call ColoraCheckBox()
         Catch ex As Exception
-            Dim strerr As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 

@@ -25,7 +25,7 @@ Partial Public Class FRM__INSG
     Catch ex As Exception
       ' GestError logs and reports the error. The exception is not rethrown, so a failure never
       ' escapes the CheckedChanged event, and the check state the user set stays as it is.
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
 
   End Sub
@@ -35,7 +35,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
 
   End Sub
@@ -45,7 +45,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
 
   End Sub
@@ -55,7 +55,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -64,7 +64,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -73,7 +73,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -82,7 +82,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -91,7 +91,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -100,7 +100,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -109,7 +109,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -118,7 +118,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -132,7 +132,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -141,7 +141,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -150,7 +150,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -159,7 +159,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -168,7 +168,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -177,7 +177,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -186,7 +186,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -195,7 +195,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -204,7 +204,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -213,7 +213,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -233,7 +233,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -242,7 +242,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -251,7 +251,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -260,7 +260,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -278,7 +278,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
 
   End Sub
@@ -291,7 +291,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -300,7 +300,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -309,7 +309,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -318,7 +318,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -327,7 +327,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -336,7 +336,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -345,7 +345,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -354,7 +354,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -363,7 +363,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -372,7 +372,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -381,7 +381,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -390,7 +390,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -399,7 +399,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -408,7 +408,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -417,7 +417,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -426,7 +426,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -435,7 +435,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
 
   End Sub
@@ -445,7 +445,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
 
   End Sub
@@ -455,7 +455,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -464,7 +464,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -473,7 +473,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -482,7 +482,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -491,7 +491,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -500,7 +500,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -509,7 +509,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -518,7 +518,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -527,7 +527,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -536,7 +536,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -545,7 +545,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -554,7 +554,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
   End Sub
 
@@ -566,7 +566,7 @@ Partial Public Class FRM__INSG
       ColoraCheckBox()
 
     Catch ex As Exception
-      Dim sTmp As String = CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
+      CLN__STD.GestError(ex, Me, "", Me.oApp.InfoError, Me.oApp.ErrorLogFile, True)
     End Try
 
   End Sub

@@ -8,11 +8,6 @@ Imports SytaVan.CLE__CLDP
 Partial Public Class FRM__INSG
     Inherits FRM__CHIL
 
-#Region "Proprieta''"
-
-    Private Shared __ENCList As New ArrayList
-#End Region
-
     <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
     End Sub
 

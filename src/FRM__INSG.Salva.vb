@@ -17,7 +17,6 @@ Partial Public Class FRM__INSG
     ''' </summary>
     Public Overridable Function Salva() As Boolean
 #Region "Dichiarazione variabili locali"
-        Dim strRis As String
         ' Fallback base length used only when TABINSG has no rows.
         Dim nCodartLen As Integer = 18 'lunghezza MAX cod. articolo attuale
         Dim MaxCodartLenEff As Integer = 0   'maxlen codart effettiva
@@ -165,7 +164,7 @@ Partial Public Class FRM__INSG
             Return True
         Catch ex As Exception
             ' The error is logged and the function ends without a Return, so the result is False.
-            strRis = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Function
 
