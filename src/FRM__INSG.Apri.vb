@@ -3,10 +3,6 @@
 Partial Public Class FRM__INSG
     Inherits FRM__CHIL
 
-#Region "Dichiarazioni"
-
-#End Region
-
 #Region "Controlli Degli Eventi"
 
     ''' <summary>
@@ -49,8 +45,7 @@ Partial Public Class FRM__INSG
     Public WithEvents ckTb_modptnext_29 As NTSCheckBox
     Public WithEvents ckTb_modptnext_30 As NTSCheckBox
 
-#Region "Controlli Custom - Pianificatore Modelli"
-    'Folder Pianificazione Modelli
+#Region " Moduli partner "
     Public Overridable Sub ckTb_modptn_29_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptn_29.CheckedChanged
         ' This handler only recolours the checkboxes. It does not test bInLoad, so it also runs
         ' when binding sets the checkbox value during Apri.
@@ -73,7 +68,6 @@ Partial Public Class FRM__INSG
             CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
-    'Folder Pianificazione Modelli extraInsg
     Public Overridable Sub ckTb_modptnext_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckTb_modptnext_1.CheckedChanged
         Try
             ColoraCheckBox()
@@ -291,7 +285,8 @@ Partial Public Class FRM__INSG
 #Region "Apertura Maschera"
     ''' <summary>
     ''' Opens the company settings for DittaCorrente. It loads the record, creates and saves one
-    ''' with default values when none exists, then labels and colours the model-planning checkboxes.
+    ''' with default values when none exists, then labels the partner-module checkboxes and colours
+    ''' the module checkboxes.
     ''' </summary>
     Public Overridable Function Apri() As Boolean
         Try

@@ -1655,11 +1655,6 @@ Partial Public Class FRM__INSG
     End Sub
 
 
-#Region " Moduli IVA Standard"
-
-#End Region
-
-
 #End Region
 
 End Class

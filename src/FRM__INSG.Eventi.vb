@@ -9,8 +9,6 @@ Imports DevExpress.XtraEditors.Controls
 
 Partial Public Class FRM__INSG
     Inherits FRM__CHIL
-    'Dichiarazione BindingSource
-    'Dichiarazione Cle
 
 #Region "Controls Declaration"
     Public WithEvents edTb_seriemaxlen As NTSTextBoxNum

@@ -8,7 +8,7 @@ Imports SytaVan.CLN__STD
 Partial Public Class FRM__INSG
     Inherits SytaVan.FRM__CHIL
 
-#Region " MODULI SUPPLEMEMTARE ADD-ON GESTIONE EMAIL EST "
+#Region " Moduli supplementari estesi "
     ''' <summary>
     ''' Every handler in this region has the same body and differs only in the control named in its
     ''' Handles clause. That clause is the only wiring, so renaming or deleting a ckTb_modsupext box
@@ -229,9 +229,9 @@ Partial Public Class FRM__INSG
         End Try
     End Sub
 #End Region
-#Region " MODULI ADDENIDUM PER MODIFICHE ISPEZIONI "
+#Region " Moduli partner "
     ''' <summary>
-    ''' The addendum-module handlers repeat the supplementary-module pattern above and call the same
+    ''' The partner-module handlers repeat the supplementary-module pattern above and call the same
     ''' ColoraCheckBox. Both groups therefore share one colouring routine, and changing that routine
     ''' changes the response to a tick in either group.
     ''' </summary>

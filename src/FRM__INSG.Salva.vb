@@ -4,11 +4,6 @@ Imports SytaVan.CLN__STD
 Partial Public Class FRM__INSG
     Inherits FRM__CHIL
 
-    '==============================================================
-    ' [FORM DATASET]
-    ' Dichiarazioni dataset associato e tipo cle agganciato
-    '==============================================================
-
 #Region " Metodi Personalizzati "
 
     ''' <summary>
@@ -38,7 +33,7 @@ Partial Public Class FRM__INSG
                 If ckSc3.Checked Or ckSc4.Checked Or Not ckSconClCliDaList.Checked Or
                     cbSc1.SelectedValue <> "S" Or cbSc2.SelectedValue <> "S" Or cbSc3.SelectedValue <> "S" Or cbSc4.SelectedValue <> "S" Or cbSc5.SelectedValue <> "C" Or
                     cbSc6.SelectedValue <> "C" Or Not ckSconSpecNoCum.Checked Or cbScPrior.SelectedValue <> "ABCDEF" Then
-                    oApp.MsgBoxErr(oapp.tr(me, 130431654866172051, "Il flag 'Gestisci sconti generici cliente con sconti generici articolo' può essere spuntato solo SE:" & vbCrLf &
+                    oApp.MsgBoxErr(oApp.Tr(Me, 130431654866172051, "Il flag 'Gestisci sconti generici cliente con sconti generici articolo' può essere spuntato solo SE:" & vbCrLf &
                         "- non è spuntata la gestione degli sconti per classi articolo (ovvero C, D)" & vbCrLf &
                         "- gli sconti da 1 a 4 sono impostati su 'sostitutivo' e 5 e 6 su 'cumulativo'" & vbCrLf &
                         "- è spuntato il flag 'Classe sconto cliente presa da numero listino'" & vbCrLf &
@@ -93,7 +88,7 @@ Partial Public Class FRM__INSG
                         End If
                     End If
                     ' Shown for any length change that passed the check, with No as the default.
-                    DlgRis = oApp.MsgBoxInfoYesNo_DefNo(oApp.tr(Me, 130547450994071564, "Attenzione!" & vbCrLf & _
+                    DlgRis = oApp.MsgBoxInfoYesNo_DefNo(oApp.Tr(Me, 130547450994071564, "Attenzione!" & vbCrLf & _
                                                                 "Si sta variando la lunghezza del codice articolo da |" & nCodartLen.ToString & "| a |" & _
                                                                 edTb_maxlencodart.Text & _
                                                                 "| caratteri." _
