@@ -20,7 +20,7 @@ Partial Public Class FRM__INSG
     ''' </summary>
     Public Overridable Sub ColoraCheckBox()
 
-        Dim if_selezionato As Boolean
+        Dim non_acquistato As Boolean
         Dim i As Integer
         Dim stringa_moduli As String = ""
         Dim descrizione_mod As String
@@ -53,9 +53,9 @@ Partial Public Class FRM__INSG
                 ' both branches on every pass, so the value from the previous position can never
                 ' carry over to the next checkbox.
                 If UCase(Mid(stringa_moduli, i + 1, 1)) = "N" Then
-                    if_selezionato = True
+                    non_acquistato = True
                 Else
-                    if_selezionato = False
+                    non_acquistato = False
                 End If
 
                 ' The description is requested with the same one-based position as the character
@@ -79,7 +79,7 @@ Partial Public Class FRM__INSG
                         ' asterisks, and an untick or a non-"N" character removes the marker. Both
                         ' operands are Boolean, so And here is a plain logical AND: the asterisk
                         ' needs both the tick and the flag.
-                        If Me.ckTb_mod_1.Checked And if_selezionato Then
+                        If Me.ckTb_mod_1.Checked And non_acquistato Then
                             Me.ckTb_mod_1.Text = descrizione_mod & colore_stringa
                         Else
                             ' This branch runs both when the box is unticked and when the
@@ -90,7 +90,7 @@ Partial Public Class FRM__INSG
 
                     Case 1
 
-                        If Me.ckTb_mod_2.Checked And if_selezionato Then
+                        If Me.ckTb_mod_2.Checked And non_acquistato Then
                             Me.ckTb_mod_2.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_2.Text = descrizione_mod
@@ -98,7 +98,7 @@ Partial Public Class FRM__INSG
 
                     Case 2
 
-                        If Me.ckTb_mod_3.Checked And if_selezionato Then
+                        If Me.ckTb_mod_3.Checked And non_acquistato Then
                             Me.ckTb_mod_3.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_3.Text = descrizione_mod
@@ -106,7 +106,7 @@ Partial Public Class FRM__INSG
 
                     Case 3
 
-                        If Me.ckTb_mod_4.Checked And if_selezionato Then
+                        If Me.ckTb_mod_4.Checked And non_acquistato Then
                             Me.ckTb_mod_4.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_4.Text = descrizione_mod
@@ -114,7 +114,7 @@ Partial Public Class FRM__INSG
 
                     Case 4
 
-                        If Me.ckTb_mod_5.Checked And if_selezionato Then
+                        If Me.ckTb_mod_5.Checked And non_acquistato Then
                             Me.ckTb_mod_5.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_5.Text = descrizione_mod
@@ -122,7 +122,7 @@ Partial Public Class FRM__INSG
 
                     Case 5
 
-                        If Me.ckTb_mod_6.Checked And if_selezionato Then
+                        If Me.ckTb_mod_6.Checked And non_acquistato Then
                             Me.ckTb_mod_6.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_6.Text = descrizione_mod
@@ -130,7 +130,7 @@ Partial Public Class FRM__INSG
 
                     Case 6
 
-                        If Me.ckTb_mod_7.Checked And if_selezionato Then
+                        If Me.ckTb_mod_7.Checked And non_acquistato Then
                             Me.ckTb_mod_7.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_7.Text = descrizione_mod
@@ -138,7 +138,7 @@ Partial Public Class FRM__INSG
 
                     Case 7
 
-                        If Me.ckTb_mod_8.Checked And if_selezionato Then
+                        If Me.ckTb_mod_8.Checked And non_acquistato Then
                             Me.ckTb_mod_8.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_8.Text = descrizione_mod
@@ -146,7 +146,7 @@ Partial Public Class FRM__INSG
 
                     Case 8
 
-                        If Me.ckTb_mod_9.Checked And if_selezionato Then
+                        If Me.ckTb_mod_9.Checked And non_acquistato Then
                             Me.ckTb_mod_9.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_9.Text = descrizione_mod
@@ -154,7 +154,7 @@ Partial Public Class FRM__INSG
 
                     Case 9
 
-                        If Me.ckTb_mod_10.Checked And if_selezionato Then
+                        If Me.ckTb_mod_10.Checked And non_acquistato Then
                             Me.ckTb_mod_10.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_10.Text = descrizione_mod
@@ -162,7 +162,7 @@ Partial Public Class FRM__INSG
 
                     Case 10
 
-                        If Me.ckTb_mod_11.Checked And if_selezionato Then
+                        If Me.ckTb_mod_11.Checked And non_acquistato Then
                             Me.ckTb_mod_11.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_11.Text = descrizione_mod
@@ -170,7 +170,7 @@ Partial Public Class FRM__INSG
 
                     Case 11
 
-                        If Me.ckTb_mod_12.Checked And if_selezionato Then
+                        If Me.ckTb_mod_12.Checked And non_acquistato Then
                             Me.ckTb_mod_12.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_12.Text = descrizione_mod
@@ -178,7 +178,7 @@ Partial Public Class FRM__INSG
 
                     Case 12
 
-                        If Me.ckTb_mod_13.Checked And if_selezionato Then
+                        If Me.ckTb_mod_13.Checked And non_acquistato Then
                             Me.ckTb_mod_13.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_13.Text = descrizione_mod
@@ -186,7 +186,7 @@ Partial Public Class FRM__INSG
 
                     Case 13
 
-                        If Me.ckTb_mod_14.Checked And if_selezionato Then
+                        If Me.ckTb_mod_14.Checked And non_acquistato Then
                             Me.ckTb_mod_14.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_14.Text = descrizione_mod
@@ -196,7 +196,7 @@ Partial Public Class FRM__INSG
 
                         ' This is the last of the first 15 positions; i = 15 moves on to the
                         ' ckTb_mod2 group.
-                        If Me.ckTb_mod_15.Checked And if_selezionato Then
+                        If Me.ckTb_mod_15.Checked And non_acquistato Then
                             Me.ckTb_mod_15.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod_15.Text = descrizione_mod
@@ -212,7 +212,7 @@ Partial Public Class FRM__INSG
                         ' The second 15-box group starts at i = 15, which is character 16.
                         ' ckTb_mod2_n is driven by character 15 + n, so ckTb_mod2_15 reads
                         ' character 30.
-                        If Me.ckTb_mod2_1.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_1.Checked And non_acquistato Then
                             Me.ckTb_mod2_1.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_1.Text = descrizione_mod
@@ -220,7 +220,7 @@ Partial Public Class FRM__INSG
 
                     Case 16
 
-                        If Me.ckTb_mod2_2.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_2.Checked And non_acquistato Then
                             Me.ckTb_mod2_2.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_2.Text = descrizione_mod
@@ -228,7 +228,7 @@ Partial Public Class FRM__INSG
 
                     Case 17
 
-                        If Me.ckTb_mod2_3.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_3.Checked And non_acquistato Then
                             Me.ckTb_mod2_3.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_3.Text = descrizione_mod
@@ -236,7 +236,7 @@ Partial Public Class FRM__INSG
 
                     Case 18
 
-                        If Me.ckTb_mod2_4.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_4.Checked And non_acquistato Then
                             Me.ckTb_mod2_4.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_4.Text = descrizione_mod
@@ -244,7 +244,7 @@ Partial Public Class FRM__INSG
 
                     Case 19
 
-                        If Me.ckTb_mod2_5.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_5.Checked And non_acquistato Then
                             Me.ckTb_mod2_5.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_5.Text = descrizione_mod
@@ -252,7 +252,7 @@ Partial Public Class FRM__INSG
 
                     Case 20
 
-                        If Me.ckTb_mod2_6.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_6.Checked And non_acquistato Then
                             Me.ckTb_mod2_6.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_6.Text = descrizione_mod
@@ -260,7 +260,7 @@ Partial Public Class FRM__INSG
 
                     Case 21
 
-                        If Me.ckTb_mod2_7.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_7.Checked And non_acquistato Then
                             Me.ckTb_mod2_7.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_7.Text = descrizione_mod
@@ -268,7 +268,7 @@ Partial Public Class FRM__INSG
 
                     Case 22
 
-                        If Me.ckTb_mod2_8.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_8.Checked And non_acquistato Then
                             Me.ckTb_mod2_8.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_8.Text = descrizione_mod
@@ -276,7 +276,7 @@ Partial Public Class FRM__INSG
 
                     Case 23
 
-                        If Me.ckTb_mod2_9.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_9.Checked And non_acquistato Then
                             Me.ckTb_mod2_9.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_9.Text = descrizione_mod
@@ -284,7 +284,7 @@ Partial Public Class FRM__INSG
 
                     Case 24
 
-                        If Me.ckTb_mod2_10.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_10.Checked And non_acquistato Then
                             Me.ckTb_mod2_10.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_10.Text = descrizione_mod
@@ -292,7 +292,7 @@ Partial Public Class FRM__INSG
 
                     Case 25
 
-                        If Me.ckTb_mod2_11.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_11.Checked And non_acquistato Then
                             Me.ckTb_mod2_11.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_11.Text = descrizione_mod
@@ -300,7 +300,7 @@ Partial Public Class FRM__INSG
 
                     Case 26
 
-                        If Me.ckTb_mod2_12.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_12.Checked And non_acquistato Then
                             Me.ckTb_mod2_12.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_12.Text = descrizione_mod
@@ -308,7 +308,7 @@ Partial Public Class FRM__INSG
 
                     Case 27
 
-                        If Me.ckTb_mod2_13.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_13.Checked And non_acquistato Then
                             Me.ckTb_mod2_13.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_13.Text = descrizione_mod
@@ -316,7 +316,7 @@ Partial Public Class FRM__INSG
 
                     Case 28
 
-                        If Me.ckTb_mod2_14.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_14.Checked And non_acquistato Then
                             Me.ckTb_mod2_14.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_14.Text = descrizione_mod
@@ -324,7 +324,7 @@ Partial Public Class FRM__INSG
 
                     Case 29
 
-                        If Me.ckTb_mod2_15.Checked And if_selezionato Then
+                        If Me.ckTb_mod2_15.Checked And non_acquistato Then
                             Me.ckTb_mod2_15.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod2_15.Text = descrizione_mod
@@ -337,7 +337,7 @@ Partial Public Class FRM__INSG
                     Case 30
 
                         ' In the third group, ckTb_mod3_n reads character 30 + n, from 31 to 45.
-                        If Me.ckTb_mod3_1.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_1.Checked And non_acquistato Then
                             Me.ckTb_mod3_1.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_1.Text = descrizione_mod
@@ -345,7 +345,7 @@ Partial Public Class FRM__INSG
 
                     Case 31
 
-                        If Me.ckTb_mod3_2.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_2.Checked And non_acquistato Then
                             Me.ckTb_mod3_2.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_2.Text = descrizione_mod
@@ -353,7 +353,7 @@ Partial Public Class FRM__INSG
 
                     Case 32
 
-                        If Me.ckTb_mod3_3.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_3.Checked And non_acquistato Then
                             Me.ckTb_mod3_3.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_3.Text = descrizione_mod
@@ -361,7 +361,7 @@ Partial Public Class FRM__INSG
 
                     Case 33
 
-                        If Me.ckTb_mod3_4.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_4.Checked And non_acquistato Then
                             Me.ckTb_mod3_4.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_4.Text = descrizione_mod
@@ -369,7 +369,7 @@ Partial Public Class FRM__INSG
 
                     Case 34
 
-                        If Me.ckTb_mod3_5.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_5.Checked And non_acquistato Then
                             Me.ckTb_mod3_5.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_5.Text = descrizione_mod
@@ -377,7 +377,7 @@ Partial Public Class FRM__INSG
 
                     Case 35
 
-                        If Me.ckTb_mod3_6.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_6.Checked And non_acquistato Then
                             Me.ckTb_mod3_6.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_6.Text = descrizione_mod
@@ -385,7 +385,7 @@ Partial Public Class FRM__INSG
 
                     Case 36
 
-                        If Me.ckTb_mod3_7.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_7.Checked And non_acquistato Then
                             Me.ckTb_mod3_7.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_7.Text = descrizione_mod
@@ -393,7 +393,7 @@ Partial Public Class FRM__INSG
 
                     Case 37
 
-                        If Me.ckTb_mod3_8.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_8.Checked And non_acquistato Then
                             Me.ckTb_mod3_8.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_8.Text = descrizione_mod
@@ -401,7 +401,7 @@ Partial Public Class FRM__INSG
 
                     Case 38
 
-                        If Me.ckTb_mod3_9.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_9.Checked And non_acquistato Then
                             Me.ckTb_mod3_9.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_9.Text = descrizione_mod
@@ -409,7 +409,7 @@ Partial Public Class FRM__INSG
 
                     Case 39
 
-                        If Me.ckTb_mod3_10.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_10.Checked And non_acquistato Then
                             Me.ckTb_mod3_10.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_10.Text = descrizione_mod
@@ -417,7 +417,7 @@ Partial Public Class FRM__INSG
 
                     Case 40
 
-                        If Me.ckTb_mod3_11.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_11.Checked And non_acquistato Then
                             Me.ckTb_mod3_11.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_11.Text = descrizione_mod
@@ -425,7 +425,7 @@ Partial Public Class FRM__INSG
 
                     Case 41
 
-                        If Me.ckTb_mod3_12.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_12.Checked And non_acquistato Then
                             Me.ckTb_mod3_12.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_12.Text = descrizione_mod
@@ -433,7 +433,7 @@ Partial Public Class FRM__INSG
 
                     Case 42
 
-                        If Me.ckTb_mod3_13.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_13.Checked And non_acquistato Then
                             Me.ckTb_mod3_13.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_13.Text = descrizione_mod
@@ -441,7 +441,7 @@ Partial Public Class FRM__INSG
 
                     Case 43
 
-                        If Me.ckTb_mod3_14.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_14.Checked And non_acquistato Then
                             Me.ckTb_mod3_14.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_14.Text = descrizione_mod
@@ -449,7 +449,7 @@ Partial Public Class FRM__INSG
 
                     Case 44
 
-                        If Me.ckTb_mod3_15.Checked And if_selezionato Then
+                        If Me.ckTb_mod3_15.Checked And non_acquistato Then
                             Me.ckTb_mod3_15.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod3_15.Text = descrizione_mod
@@ -464,7 +464,7 @@ Partial Public Class FRM__INSG
                         ' In the fourth group, ckTb_mod4_n reads character 45 + n, from 46 to 60.
                         ' This is the last 15-box group; from i = 60 onward each group has 30
                         ' boxes.
-                        If Me.ckTb_mod4_1.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_1.Checked And non_acquistato Then
                             Me.ckTb_mod4_1.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_1.Text = descrizione_mod
@@ -472,7 +472,7 @@ Partial Public Class FRM__INSG
 
                     Case 46
 
-                        If Me.ckTb_mod4_2.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_2.Checked And non_acquistato Then
                             Me.ckTb_mod4_2.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_2.Text = descrizione_mod
@@ -480,7 +480,7 @@ Partial Public Class FRM__INSG
 
                     Case 47
 
-                        If Me.ckTb_mod4_3.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_3.Checked And non_acquistato Then
                             Me.ckTb_mod4_3.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_3.Text = descrizione_mod
@@ -488,7 +488,7 @@ Partial Public Class FRM__INSG
 
                     Case 48
 
-                        If Me.ckTb_mod4_4.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_4.Checked And non_acquistato Then
                             Me.ckTb_mod4_4.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_4.Text = descrizione_mod
@@ -496,7 +496,7 @@ Partial Public Class FRM__INSG
 
                     Case 49
 
-                        If Me.ckTb_mod4_5.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_5.Checked And non_acquistato Then
                             Me.ckTb_mod4_5.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_5.Text = descrizione_mod
@@ -504,7 +504,7 @@ Partial Public Class FRM__INSG
 
                     Case 50
 
-                        If Me.ckTb_mod4_6.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_6.Checked And non_acquistato Then
                             Me.ckTb_mod4_6.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_6.Text = descrizione_mod
@@ -512,7 +512,7 @@ Partial Public Class FRM__INSG
 
                     Case 51
 
-                        If Me.ckTb_mod4_7.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_7.Checked And non_acquistato Then
                             Me.ckTb_mod4_7.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_7.Text = descrizione_mod
@@ -520,7 +520,7 @@ Partial Public Class FRM__INSG
 
                     Case 52
 
-                        If Me.ckTb_mod4_8.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_8.Checked And non_acquistato Then
                             Me.ckTb_mod4_8.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_8.Text = descrizione_mod
@@ -528,7 +528,7 @@ Partial Public Class FRM__INSG
 
                     Case 53
 
-                        If Me.ckTb_mod4_9.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_9.Checked And non_acquistato Then
                             Me.ckTb_mod4_9.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_9.Text = descrizione_mod
@@ -536,7 +536,7 @@ Partial Public Class FRM__INSG
 
                     Case 54
 
-                        If Me.ckTb_mod4_10.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_10.Checked And non_acquistato Then
                             Me.ckTb_mod4_10.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_10.Text = descrizione_mod
@@ -544,7 +544,7 @@ Partial Public Class FRM__INSG
 
                     Case 55
 
-                        If Me.ckTb_mod4_11.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_11.Checked And non_acquistato Then
                             Me.ckTb_mod4_11.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_11.Text = descrizione_mod
@@ -552,7 +552,7 @@ Partial Public Class FRM__INSG
 
                     Case 56
 
-                        If Me.ckTb_mod4_12.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_12.Checked And non_acquistato Then
                             Me.ckTb_mod4_12.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_12.Text = descrizione_mod
@@ -560,7 +560,7 @@ Partial Public Class FRM__INSG
 
                     Case 57
 
-                        If Me.ckTb_mod4_13.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_13.Checked And non_acquistato Then
                             Me.ckTb_mod4_13.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_13.Text = descrizione_mod
@@ -568,7 +568,7 @@ Partial Public Class FRM__INSG
 
                     Case 58
 
-                        If Me.ckTb_mod4_14.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_14.Checked And non_acquistato Then
                             Me.ckTb_mod4_14.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_14.Text = descrizione_mod
@@ -576,7 +576,7 @@ Partial Public Class FRM__INSG
 
                     Case 59
 
-                        If Me.ckTb_mod4_15.Checked And if_selezionato Then
+                        If Me.ckTb_mod4_15.Checked And non_acquistato Then
                             Me.ckTb_mod4_15.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_mod4_15.Text = descrizione_mod
@@ -590,7 +590,7 @@ Partial Public Class FRM__INSG
 
                         ' In the first 30-box group, ckTb_modsup_n reads character 60 + n, so
                         ' ckTb_modsup_30 reads character 90.
-                        If Me.ckTb_modsup_1.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_1.Checked And non_acquistato Then
                             Me.ckTb_modsup_1.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_1.Text = descrizione_mod
@@ -598,7 +598,7 @@ Partial Public Class FRM__INSG
 
                     Case 61
 
-                        If Me.ckTb_modsup_2.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_2.Checked And non_acquistato Then
                             Me.ckTb_modsup_2.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_2.Text = descrizione_mod
@@ -606,7 +606,7 @@ Partial Public Class FRM__INSG
 
                     Case 62
 
-                        If Me.ckTb_modsup_3.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_3.Checked And non_acquistato Then
                             Me.ckTb_modsup_3.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_3.Text = descrizione_mod
@@ -614,7 +614,7 @@ Partial Public Class FRM__INSG
 
                     Case 63
 
-                        If Me.ckTb_modsup_4.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_4.Checked And non_acquistato Then
                             Me.ckTb_modsup_4.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_4.Text = descrizione_mod
@@ -622,7 +622,7 @@ Partial Public Class FRM__INSG
 
                     Case 64
 
-                        If Me.ckTb_modsup_5.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_5.Checked And non_acquistato Then
                             Me.ckTb_modsup_5.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_5.Text = descrizione_mod
@@ -630,7 +630,7 @@ Partial Public Class FRM__INSG
 
                     Case 65
 
-                        If Me.ckTb_modsup_6.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_6.Checked And non_acquistato Then
                             Me.ckTb_modsup_6.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_6.Text = descrizione_mod
@@ -638,7 +638,7 @@ Partial Public Class FRM__INSG
 
                     Case 66
 
-                        If Me.ckTb_modsup_7.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_7.Checked And non_acquistato Then
                             Me.ckTb_modsup_7.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_7.Text = descrizione_mod
@@ -646,7 +646,7 @@ Partial Public Class FRM__INSG
 
                     Case 67
 
-                        If Me.ckTb_modsup_8.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_8.Checked And non_acquistato Then
                             Me.ckTb_modsup_8.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_8.Text = descrizione_mod
@@ -654,7 +654,7 @@ Partial Public Class FRM__INSG
 
                     Case 68
 
-                        If Me.ckTb_modsup_9.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_9.Checked And non_acquistato Then
                             Me.ckTb_modsup_9.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_9.Text = descrizione_mod
@@ -662,7 +662,7 @@ Partial Public Class FRM__INSG
 
                     Case 69
 
-                        If Me.ckTb_modsup_10.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_10.Checked And non_acquistato Then
                             Me.ckTb_modsup_10.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_10.Text = descrizione_mod
@@ -670,7 +670,7 @@ Partial Public Class FRM__INSG
 
                     Case 70
 
-                        If Me.ckTb_modsup_11.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_11.Checked And non_acquistato Then
                             Me.ckTb_modsup_11.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_11.Text = descrizione_mod
@@ -679,7 +679,7 @@ Partial Public Class FRM__INSG
 
                     Case 71
 
-                        If Me.ckTb_modsup_12.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_12.Checked And non_acquistato Then
                             Me.ckTb_modsup_12.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_12.Text = descrizione_mod
@@ -688,7 +688,7 @@ Partial Public Class FRM__INSG
 
                     Case 72
 
-                        If Me.ckTb_modsup_13.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_13.Checked And non_acquistato Then
                             Me.ckTb_modsup_13.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_13.Text = descrizione_mod
@@ -696,7 +696,7 @@ Partial Public Class FRM__INSG
 
                     Case 73
 
-                        If Me.ckTb_modsup_14.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_14.Checked And non_acquistato Then
                             Me.ckTb_modsup_14.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_14.Text = descrizione_mod
@@ -705,7 +705,7 @@ Partial Public Class FRM__INSG
 
                     Case 74
 
-                        If Me.ckTb_modsup_15.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_15.Checked And non_acquistato Then
                             Me.ckTb_modsup_15.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_15.Text = descrizione_mod
@@ -713,7 +713,7 @@ Partial Public Class FRM__INSG
 
                     Case 75
 
-                        If Me.ckTb_modsup_16.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_16.Checked And non_acquistato Then
                             Me.ckTb_modsup_16.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_16.Text = descrizione_mod
@@ -722,7 +722,7 @@ Partial Public Class FRM__INSG
 
                     Case 76
 
-                        If Me.ckTb_modsup_17.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_17.Checked And non_acquistato Then
                             Me.ckTb_modsup_17.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_17.Text = descrizione_mod
@@ -731,7 +731,7 @@ Partial Public Class FRM__INSG
 
                     Case 77
 
-                        If Me.ckTb_modsup_18.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_18.Checked And non_acquistato Then
                             Me.ckTb_modsup_18.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_18.Text = descrizione_mod
@@ -740,7 +740,7 @@ Partial Public Class FRM__INSG
 
                     Case 78
 
-                        If Me.ckTb_modsup_19.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_19.Checked And non_acquistato Then
                             Me.ckTb_modsup_19.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_19.Text = descrizione_mod
@@ -749,7 +749,7 @@ Partial Public Class FRM__INSG
 
                     Case 79
 
-                        If Me.ckTb_modsup_20.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_20.Checked And non_acquistato Then
                             Me.ckTb_modsup_20.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_20.Text = descrizione_mod
@@ -758,7 +758,7 @@ Partial Public Class FRM__INSG
 
                     Case 80
 
-                        If Me.ckTb_modsup_21.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_21.Checked And non_acquistato Then
                             Me.ckTb_modsup_21.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_21.Text = descrizione_mod
@@ -767,7 +767,7 @@ Partial Public Class FRM__INSG
 
                     Case 81
 
-                        If Me.ckTb_modsup_22.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_22.Checked And non_acquistato Then
                             Me.ckTb_modsup_22.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_22.Text = descrizione_mod
@@ -776,7 +776,7 @@ Partial Public Class FRM__INSG
 
                     Case 82
 
-                        If Me.ckTb_modsup_23.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_23.Checked And non_acquistato Then
                             Me.ckTb_modsup_23.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_23.Text = descrizione_mod
@@ -785,7 +785,7 @@ Partial Public Class FRM__INSG
 
                     Case 83
 
-                        If Me.ckTb_modsup_24.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_24.Checked And non_acquistato Then
                             Me.ckTb_modsup_24.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_24.Text = descrizione_mod
@@ -794,7 +794,7 @@ Partial Public Class FRM__INSG
 
                     Case 84
 
-                        If Me.ckTb_modsup_25.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_25.Checked And non_acquistato Then
                             Me.ckTb_modsup_25.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_25.Text = descrizione_mod
@@ -803,7 +803,7 @@ Partial Public Class FRM__INSG
 
                     Case 85
 
-                        If Me.ckTb_modsup_26.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_26.Checked And non_acquistato Then
                             Me.ckTb_modsup_26.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_26.Text = descrizione_mod
@@ -812,7 +812,7 @@ Partial Public Class FRM__INSG
 
                     Case 86
 
-                        If Me.ckTb_modsup_27.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_27.Checked And non_acquistato Then
                             Me.ckTb_modsup_27.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_27.Text = descrizione_mod
@@ -821,7 +821,7 @@ Partial Public Class FRM__INSG
 
                     Case 87
 
-                        If Me.ckTb_modsup_28.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_28.Checked And non_acquistato Then
                             Me.ckTb_modsup_28.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_28.Text = descrizione_mod
@@ -830,7 +830,7 @@ Partial Public Class FRM__INSG
 
                     Case 88
 
-                        If Me.ckTb_modsup_29.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_29.Checked And non_acquistato Then
                             Me.ckTb_modsup_29.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_29.Text = descrizione_mod
@@ -838,7 +838,7 @@ Partial Public Class FRM__INSG
 
                     Case 89
 
-                        If Me.ckTb_modsup_30.Checked And if_selezionato Then
+                        If Me.ckTb_modsup_30.Checked And non_acquistato Then
                             Me.ckTb_modsup_30.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsup_30.Text = descrizione_mod
@@ -851,7 +851,7 @@ Partial Public Class FRM__INSG
                     Case 90
 
                         ' ckTb_modsupext_n reads character 90 + n, from 91 to 120.
-                        If Me.ckTb_modsupext_1.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_1.Checked And non_acquistato Then
                             Me.ckTb_modsupext_1.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_1.Text = descrizione_mod
@@ -859,7 +859,7 @@ Partial Public Class FRM__INSG
 
                     Case 91
 
-                        If Me.ckTb_modsupext_2.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_2.Checked And non_acquistato Then
                             Me.ckTb_modsupext_2.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_2.Text = descrizione_mod
@@ -867,7 +867,7 @@ Partial Public Class FRM__INSG
 
                     Case 92
 
-                        If Me.ckTb_modsupext_3.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_3.Checked And non_acquistato Then
                             Me.ckTb_modsupext_3.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_3.Text = descrizione_mod
@@ -875,7 +875,7 @@ Partial Public Class FRM__INSG
 
                     Case 93
 
-                        If Me.ckTb_modsupext_4.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_4.Checked And non_acquistato Then
                             Me.ckTb_modsupext_4.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_4.Text = descrizione_mod
@@ -883,7 +883,7 @@ Partial Public Class FRM__INSG
 
                     Case 94
 
-                        If Me.ckTb_modsupext_5.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_5.Checked And non_acquistato Then
                             Me.ckTb_modsupext_5.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_5.Text = descrizione_mod
@@ -891,7 +891,7 @@ Partial Public Class FRM__INSG
 
                     Case 95
 
-                        If Me.ckTb_modsupext_6.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_6.Checked And non_acquistato Then
                             Me.ckTb_modsupext_6.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_6.Text = descrizione_mod
@@ -899,7 +899,7 @@ Partial Public Class FRM__INSG
 
                     Case 96
 
-                        If Me.ckTb_modsupext_7.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_7.Checked And non_acquistato Then
                             Me.ckTb_modsupext_7.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_7.Text = descrizione_mod
@@ -907,7 +907,7 @@ Partial Public Class FRM__INSG
 
                     Case 97
 
-                        If Me.ckTb_modsupext_8.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_8.Checked And non_acquistato Then
                             Me.ckTb_modsupext_8.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_8.Text = descrizione_mod
@@ -915,7 +915,7 @@ Partial Public Class FRM__INSG
 
                     Case 98
 
-                        If Me.ckTb_modsupext_9.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_9.Checked And non_acquistato Then
                             Me.ckTb_modsupext_9.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_9.Text = descrizione_mod
@@ -923,7 +923,7 @@ Partial Public Class FRM__INSG
 
                     Case 99
 
-                        If Me.ckTb_modsupext_10.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_10.Checked And non_acquistato Then
                             Me.ckTb_modsupext_10.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_10.Text = descrizione_mod
@@ -931,7 +931,7 @@ Partial Public Class FRM__INSG
 
                     Case 100
 
-                        If Me.ckTb_modsupext_11.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_11.Checked And non_acquistato Then
                             Me.ckTb_modsupext_11.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_11.Text = descrizione_mod
@@ -940,7 +940,7 @@ Partial Public Class FRM__INSG
 
                     Case 101
 
-                        If Me.ckTb_modsupext_12.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_12.Checked And non_acquistato Then
                             Me.ckTb_modsupext_12.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_12.Text = descrizione_mod
@@ -949,7 +949,7 @@ Partial Public Class FRM__INSG
 
                     Case 102
 
-                        If Me.ckTb_modsupext_13.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_13.Checked And non_acquistato Then
                             Me.ckTb_modsupext_13.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_13.Text = descrizione_mod
@@ -957,7 +957,7 @@ Partial Public Class FRM__INSG
 
                     Case 103
 
-                        If Me.ckTb_modsupext_14.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_14.Checked And non_acquistato Then
                             Me.ckTb_modsupext_14.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_14.Text = descrizione_mod
@@ -966,7 +966,7 @@ Partial Public Class FRM__INSG
 
                     Case 104
 
-                        If Me.ckTb_modsupext_15.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_15.Checked And non_acquistato Then
                             Me.ckTb_modsupext_15.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_15.Text = descrizione_mod
@@ -974,7 +974,7 @@ Partial Public Class FRM__INSG
 
                     Case 105
 
-                        If Me.ckTb_modsupext_16.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_16.Checked And non_acquistato Then
                             Me.ckTb_modsupext_16.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_16.Text = descrizione_mod
@@ -983,7 +983,7 @@ Partial Public Class FRM__INSG
 
                     Case 106
 
-                        If Me.ckTb_modsupext_17.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_17.Checked And non_acquistato Then
                             Me.ckTb_modsupext_17.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_17.Text = descrizione_mod
@@ -992,7 +992,7 @@ Partial Public Class FRM__INSG
 
                     Case 107
 
-                        If Me.ckTb_modsupext_18.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_18.Checked And non_acquistato Then
                             Me.ckTb_modsupext_18.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_18.Text = descrizione_mod
@@ -1001,7 +1001,7 @@ Partial Public Class FRM__INSG
 
                     Case 108
 
-                        If Me.ckTb_modsupext_19.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_19.Checked And non_acquistato Then
                             Me.ckTb_modsupext_19.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_19.Text = descrizione_mod
@@ -1010,7 +1010,7 @@ Partial Public Class FRM__INSG
 
                     Case 109
 
-                        If Me.ckTb_modsupext_20.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_20.Checked And non_acquistato Then
                             Me.ckTb_modsupext_20.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_20.Text = descrizione_mod
@@ -1019,7 +1019,7 @@ Partial Public Class FRM__INSG
 
                     Case 110
 
-                        If Me.ckTb_modsupext_21.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_21.Checked And non_acquistato Then
                             Me.ckTb_modsupext_21.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_21.Text = descrizione_mod
@@ -1028,7 +1028,7 @@ Partial Public Class FRM__INSG
 
                     Case 111
 
-                        If Me.ckTb_modsupext_22.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_22.Checked And non_acquistato Then
                             Me.ckTb_modsupext_22.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_22.Text = descrizione_mod
@@ -1037,7 +1037,7 @@ Partial Public Class FRM__INSG
 
                     Case 112
 
-                        If Me.ckTb_modsupext_23.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_23.Checked And non_acquistato Then
                             Me.ckTb_modsupext_23.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_23.Text = descrizione_mod
@@ -1046,7 +1046,7 @@ Partial Public Class FRM__INSG
 
                     Case 113
 
-                        If Me.ckTb_modsupext_24.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_24.Checked And non_acquistato Then
                             Me.ckTb_modsupext_24.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_24.Text = descrizione_mod
@@ -1055,7 +1055,7 @@ Partial Public Class FRM__INSG
 
                     Case 114
 
-                        If Me.ckTb_modsupext_25.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_25.Checked And non_acquistato Then
                             Me.ckTb_modsupext_25.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_25.Text = descrizione_mod
@@ -1064,7 +1064,7 @@ Partial Public Class FRM__INSG
 
                     Case 115
 
-                        If Me.ckTb_modsupext_26.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_26.Checked And non_acquistato Then
                             Me.ckTb_modsupext_26.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_26.Text = descrizione_mod
@@ -1073,7 +1073,7 @@ Partial Public Class FRM__INSG
 
                     Case 116
 
-                        If Me.ckTb_modsupext_27.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_27.Checked And non_acquistato Then
                             Me.ckTb_modsupext_27.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_27.Text = descrizione_mod
@@ -1082,7 +1082,7 @@ Partial Public Class FRM__INSG
 
                     Case 117
 
-                        If Me.ckTb_modsupext_28.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_28.Checked And non_acquistato Then
                             Me.ckTb_modsupext_28.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_28.Text = descrizione_mod
@@ -1091,7 +1091,7 @@ Partial Public Class FRM__INSG
 
                     Case 118
 
-                        If Me.ckTb_modsupext_29.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_29.Checked And non_acquistato Then
                             Me.ckTb_modsupext_29.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_29.Text = descrizione_mod
@@ -1099,7 +1099,7 @@ Partial Public Class FRM__INSG
 
                     Case 119
 
-                        If Me.ckTb_modsupext_30.Checked And if_selezionato Then
+                        If Me.ckTb_modsupext_30.Checked And non_acquistato Then
                             Me.ckTb_modsupext_30.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modsupext_30.Text = descrizione_mod
@@ -1112,7 +1112,7 @@ Partial Public Class FRM__INSG
                     Case 120
 
                         ' ckTb_modptn_n reads character 120 + n, from 121 to 150.
-                        If Me.ckTb_modptn_1.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_1.Checked And non_acquistato Then
                             Me.ckTb_modptn_1.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_1.Text = descrizione_mod
@@ -1120,7 +1120,7 @@ Partial Public Class FRM__INSG
 
                     Case 121
 
-                        If Me.ckTb_modptn_2.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_2.Checked And non_acquistato Then
                             Me.ckTb_modptn_2.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_2.Text = descrizione_mod
@@ -1128,7 +1128,7 @@ Partial Public Class FRM__INSG
 
                     Case 122
 
-                        If Me.ckTb_modptn_3.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_3.Checked And non_acquistato Then
                             Me.ckTb_modptn_3.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_3.Text = descrizione_mod
@@ -1136,7 +1136,7 @@ Partial Public Class FRM__INSG
 
                     Case 123
 
-                        If Me.ckTb_modptn_4.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_4.Checked And non_acquistato Then
                             Me.ckTb_modptn_4.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_4.Text = descrizione_mod
@@ -1144,7 +1144,7 @@ Partial Public Class FRM__INSG
 
                     Case 124
 
-                        If Me.ckTb_modptn_5.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_5.Checked And non_acquistato Then
                             Me.ckTb_modptn_5.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_5.Text = descrizione_mod
@@ -1152,7 +1152,7 @@ Partial Public Class FRM__INSG
 
                     Case 125
 
-                        If Me.ckTb_modptn_6.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_6.Checked And non_acquistato Then
                             Me.ckTb_modptn_6.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_6.Text = descrizione_mod
@@ -1160,7 +1160,7 @@ Partial Public Class FRM__INSG
 
                     Case 126
 
-                        If Me.ckTb_modptn_7.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_7.Checked And non_acquistato Then
                             Me.ckTb_modptn_7.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_7.Text = descrizione_mod
@@ -1169,7 +1169,7 @@ Partial Public Class FRM__INSG
 
                     Case 127
 
-                        If Me.ckTb_modptn_8.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_8.Checked And non_acquistato Then
                             Me.ckTb_modptn_8.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_8.Text = descrizione_mod
@@ -1178,7 +1178,7 @@ Partial Public Class FRM__INSG
 
                     Case 128
 
-                        If Me.ckTb_modptn_9.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_9.Checked And non_acquistato Then
                             Me.ckTb_modptn_9.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_9.Text = descrizione_mod
@@ -1187,7 +1187,7 @@ Partial Public Class FRM__INSG
 
                     Case 129
 
-                        If Me.ckTb_modptn_10.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_10.Checked And non_acquistato Then
                             Me.ckTb_modptn_10.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_10.Text = descrizione_mod
@@ -1196,7 +1196,7 @@ Partial Public Class FRM__INSG
 
                     Case 130
 
-                        If Me.ckTb_modptn_11.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_11.Checked And non_acquistato Then
                             Me.ckTb_modptn_11.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_11.Text = descrizione_mod
@@ -1205,7 +1205,7 @@ Partial Public Class FRM__INSG
 
                     Case 131
 
-                        If Me.ckTb_modptn_12.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_12.Checked And non_acquistato Then
                             Me.ckTb_modptn_12.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_12.Text = descrizione_mod
@@ -1214,7 +1214,7 @@ Partial Public Class FRM__INSG
 
                     Case 132
 
-                        If Me.ckTb_modptn_13.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_13.Checked And non_acquistato Then
                             Me.ckTb_modptn_13.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_13.Text = descrizione_mod
@@ -1223,7 +1223,7 @@ Partial Public Class FRM__INSG
 
                     Case 133
 
-                        If Me.ckTb_modptn_14.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_14.Checked And non_acquistato Then
                             Me.ckTb_modptn_14.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_14.Text = descrizione_mod
@@ -1232,7 +1232,7 @@ Partial Public Class FRM__INSG
 
                     Case 134
 
-                        If Me.ckTb_modptn_15.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_15.Checked And non_acquistato Then
                             Me.ckTb_modptn_15.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_15.Text = descrizione_mod
@@ -1241,7 +1241,7 @@ Partial Public Class FRM__INSG
 
                     Case 135
 
-                        If Me.ckTb_modptn_16.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_16.Checked And non_acquistato Then
                             Me.ckTb_modptn_16.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_16.Text = descrizione_mod
@@ -1250,7 +1250,7 @@ Partial Public Class FRM__INSG
 
                     Case 136
 
-                        If Me.ckTb_modptn_17.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_17.Checked And non_acquistato Then
                             Me.ckTb_modptn_17.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_17.Text = descrizione_mod
@@ -1259,7 +1259,7 @@ Partial Public Class FRM__INSG
 
                     Case 137
 
-                        If Me.ckTb_modptn_18.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_18.Checked And non_acquistato Then
                             Me.ckTb_modptn_18.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_18.Text = descrizione_mod
@@ -1268,7 +1268,7 @@ Partial Public Class FRM__INSG
 
                     Case 138
 
-                        If Me.ckTb_modptn_19.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_19.Checked And non_acquistato Then
                             Me.ckTb_modptn_19.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_19.Text = descrizione_mod
@@ -1277,7 +1277,7 @@ Partial Public Class FRM__INSG
 
                     Case 139
 
-                        If Me.ckTb_modptn_20.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_20.Checked And non_acquistato Then
                             Me.ckTb_modptn_20.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_20.Text = descrizione_mod
@@ -1286,7 +1286,7 @@ Partial Public Class FRM__INSG
 
                     Case 140
 
-                        If Me.ckTb_modptn_21.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_21.Checked And non_acquistato Then
                             Me.ckTb_modptn_21.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_21.Text = descrizione_mod
@@ -1295,7 +1295,7 @@ Partial Public Class FRM__INSG
 
                     Case 141
 
-                        If Me.ckTb_modptn_22.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_22.Checked And non_acquistato Then
                             Me.ckTb_modptn_22.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_22.Text = descrizione_mod
@@ -1304,7 +1304,7 @@ Partial Public Class FRM__INSG
 
                     Case 142
 
-                        If Me.ckTb_modptn_23.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_23.Checked And non_acquistato Then
                             Me.ckTb_modptn_23.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_23.Text = descrizione_mod
@@ -1313,7 +1313,7 @@ Partial Public Class FRM__INSG
 
                     Case 143
 
-                        If Me.ckTb_modptn_24.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_24.Checked And non_acquistato Then
                             Me.ckTb_modptn_24.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_24.Text = descrizione_mod
@@ -1322,7 +1322,7 @@ Partial Public Class FRM__INSG
 
                     Case 144
 
-                        If Me.ckTb_modptn_25.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_25.Checked And non_acquistato Then
                             Me.ckTb_modptn_25.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_25.Text = descrizione_mod
@@ -1331,7 +1331,7 @@ Partial Public Class FRM__INSG
 
                     Case 145
 
-                        If Me.ckTb_modptn_26.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_26.Checked And non_acquistato Then
                             Me.ckTb_modptn_26.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_26.Text = descrizione_mod
@@ -1340,7 +1340,7 @@ Partial Public Class FRM__INSG
 
                     Case 146
 
-                        If Me.ckTb_modptn_27.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_27.Checked And non_acquistato Then
                             Me.ckTb_modptn_27.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_27.Text = descrizione_mod
@@ -1349,7 +1349,7 @@ Partial Public Class FRM__INSG
 
                     Case 147
 
-                        If Me.ckTb_modptn_28.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_28.Checked And non_acquistato Then
                             Me.ckTb_modptn_28.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_28.Text = descrizione_mod
@@ -1358,7 +1358,7 @@ Partial Public Class FRM__INSG
 
                     Case 148
 
-                        If Me.ckTb_modptn_29.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_29.Checked And non_acquistato Then
                             Me.ckTb_modptn_29.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_29.Text = descrizione_mod
@@ -1366,7 +1366,7 @@ Partial Public Class FRM__INSG
 
                     Case 149
 
-                        If Me.ckTb_modptn_30.Checked And if_selezionato Then
+                        If Me.ckTb_modptn_30.Checked And non_acquistato Then
                             Me.ckTb_modptn_30.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptn_30.Text = descrizione_mod
@@ -1381,7 +1381,7 @@ Partial Public Class FRM__INSG
 
                         ' ckTb_modptnext_n reads character 150 + n, from 151 to 180. Since 150 +
                         ' 30 = 180, this is the highest position any checkbox uses.
-                        If Me.ckTb_modptnext_1.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_1.Checked And non_acquistato Then
                             Me.ckTb_modptnext_1.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_1.Text = descrizione_mod
@@ -1389,7 +1389,7 @@ Partial Public Class FRM__INSG
 
                     Case 151
 
-                        If Me.ckTb_modptnext_2.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_2.Checked And non_acquistato Then
                             Me.ckTb_modptnext_2.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_2.Text = descrizione_mod
@@ -1397,7 +1397,7 @@ Partial Public Class FRM__INSG
 
                     Case 152
 
-                        If Me.ckTb_modptnext_3.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_3.Checked And non_acquistato Then
                             Me.ckTb_modptnext_3.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_3.Text = descrizione_mod
@@ -1405,7 +1405,7 @@ Partial Public Class FRM__INSG
 
                     Case 153
 
-                        If Me.ckTb_modptnext_4.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_4.Checked And non_acquistato Then
                             Me.ckTb_modptnext_4.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_4.Text = descrizione_mod
@@ -1413,7 +1413,7 @@ Partial Public Class FRM__INSG
 
                     Case 154
 
-                        If Me.ckTb_modptnext_5.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_5.Checked And non_acquistato Then
                             Me.ckTb_modptnext_5.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_5.Text = descrizione_mod
@@ -1421,7 +1421,7 @@ Partial Public Class FRM__INSG
 
                     Case 155
 
-                        If Me.ckTb_modptnext_6.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_6.Checked And non_acquistato Then
                             Me.ckTb_modptnext_6.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_6.Text = descrizione_mod
@@ -1429,7 +1429,7 @@ Partial Public Class FRM__INSG
 
                     Case 156
 
-                        If Me.ckTb_modptnext_7.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_7.Checked And non_acquistato Then
                             Me.ckTb_modptnext_7.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_7.Text = descrizione_mod
@@ -1437,7 +1437,7 @@ Partial Public Class FRM__INSG
 
                     Case 157
 
-                        If Me.ckTb_modptnext_8.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_8.Checked And non_acquistato Then
                             Me.ckTb_modptnext_8.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_8.Text = descrizione_mod
@@ -1445,7 +1445,7 @@ Partial Public Class FRM__INSG
 
                     Case 158
 
-                        If Me.ckTb_modptnext_9.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_9.Checked And non_acquistato Then
                             Me.ckTb_modptnext_9.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_9.Text = descrizione_mod
@@ -1453,7 +1453,7 @@ Partial Public Class FRM__INSG
 
                     Case 159
 
-                        If Me.ckTb_modptnext_10.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_10.Checked And non_acquistato Then
                             Me.ckTb_modptnext_10.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_10.Text = descrizione_mod
@@ -1461,7 +1461,7 @@ Partial Public Class FRM__INSG
 
                     Case 160
 
-                        If Me.ckTb_modptnext_11.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_11.Checked And non_acquistato Then
                             Me.ckTb_modptnext_11.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_11.Text = descrizione_mod
@@ -1470,7 +1470,7 @@ Partial Public Class FRM__INSG
 
                     Case 161
 
-                        If Me.ckTb_modptnext_12.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_12.Checked And non_acquistato Then
                             Me.ckTb_modptnext_12.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_12.Text = descrizione_mod
@@ -1479,7 +1479,7 @@ Partial Public Class FRM__INSG
 
                     Case 162
 
-                        If Me.ckTb_modptnext_13.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_13.Checked And non_acquistato Then
                             Me.ckTb_modptnext_13.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_13.Text = descrizione_mod
@@ -1487,7 +1487,7 @@ Partial Public Class FRM__INSG
 
                     Case 163
 
-                        If Me.ckTb_modptnext_14.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_14.Checked And non_acquistato Then
                             Me.ckTb_modptnext_14.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_14.Text = descrizione_mod
@@ -1496,7 +1496,7 @@ Partial Public Class FRM__INSG
 
                     Case 164
 
-                        If Me.ckTb_modptnext_15.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_15.Checked And non_acquistato Then
                             Me.ckTb_modptnext_15.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_15.Text = descrizione_mod
@@ -1504,7 +1504,7 @@ Partial Public Class FRM__INSG
 
                     Case 165
 
-                        If Me.ckTb_modptnext_16.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_16.Checked And non_acquistato Then
                             Me.ckTb_modptnext_16.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_16.Text = descrizione_mod
@@ -1513,7 +1513,7 @@ Partial Public Class FRM__INSG
 
                     Case 166
 
-                        If Me.ckTb_modptnext_17.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_17.Checked And non_acquistato Then
                             Me.ckTb_modptnext_17.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_17.Text = descrizione_mod
@@ -1522,7 +1522,7 @@ Partial Public Class FRM__INSG
 
                     Case 167
 
-                        If Me.ckTb_modptnext_18.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_18.Checked And non_acquistato Then
                             Me.ckTb_modptnext_18.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_18.Text = descrizione_mod
@@ -1531,7 +1531,7 @@ Partial Public Class FRM__INSG
 
                     Case 168
 
-                        If Me.ckTb_modptnext_19.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_19.Checked And non_acquistato Then
                             Me.ckTb_modptnext_19.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_19.Text = descrizione_mod
@@ -1540,7 +1540,7 @@ Partial Public Class FRM__INSG
 
                     Case 169
 
-                        If Me.ckTb_modptnext_20.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_20.Checked And non_acquistato Then
                             Me.ckTb_modptnext_20.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_20.Text = descrizione_mod
@@ -1549,7 +1549,7 @@ Partial Public Class FRM__INSG
 
                     Case 170
 
-                        If Me.ckTb_modptnext_21.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_21.Checked And non_acquistato Then
                             Me.ckTb_modptnext_21.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_21.Text = descrizione_mod
@@ -1558,7 +1558,7 @@ Partial Public Class FRM__INSG
 
                     Case 171
 
-                        If Me.ckTb_modptnext_22.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_22.Checked And non_acquistato Then
                             Me.ckTb_modptnext_22.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_22.Text = descrizione_mod
@@ -1567,7 +1567,7 @@ Partial Public Class FRM__INSG
 
                     Case 172
 
-                        If Me.ckTb_modptnext_23.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_23.Checked And non_acquistato Then
                             Me.ckTb_modptnext_23.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_23.Text = descrizione_mod
@@ -1576,7 +1576,7 @@ Partial Public Class FRM__INSG
 
                     Case 173
 
-                        If Me.ckTb_modptnext_24.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_24.Checked And non_acquistato Then
                             Me.ckTb_modptnext_24.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_24.Text = descrizione_mod
@@ -1585,7 +1585,7 @@ Partial Public Class FRM__INSG
 
                     Case 174
 
-                        If Me.ckTb_modptnext_25.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_25.Checked And non_acquistato Then
                             Me.ckTb_modptnext_25.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_25.Text = descrizione_mod
@@ -1594,7 +1594,7 @@ Partial Public Class FRM__INSG
 
                     Case 175
 
-                        If Me.ckTb_modptnext_26.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_26.Checked And non_acquistato Then
                             Me.ckTb_modptnext_26.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_26.Text = descrizione_mod
@@ -1603,7 +1603,7 @@ Partial Public Class FRM__INSG
 
                     Case 176
 
-                        If Me.ckTb_modptnext_27.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_27.Checked And non_acquistato Then
                             Me.ckTb_modptnext_27.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_27.Text = descrizione_mod
@@ -1612,7 +1612,7 @@ Partial Public Class FRM__INSG
 
                     Case 177
 
-                        If Me.ckTb_modptnext_28.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_28.Checked And non_acquistato Then
                             Me.ckTb_modptnext_28.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_28.Text = descrizione_mod
@@ -1621,7 +1621,7 @@ Partial Public Class FRM__INSG
 
                     Case 178
 
-                        If Me.ckTb_modptnext_29.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_29.Checked And non_acquistato Then
                             Me.ckTb_modptnext_29.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_29.Text = descrizione_mod
@@ -1632,7 +1632,7 @@ Partial Public Class FRM__INSG
                         ' This is the highest handled position, i = 179. Each Case must stay in
                         ' step with the position that the string and OttieniDesModuloAcq use for
                         ' the same section, or captions and flags end up on the wrong checkbox.
-                        If Me.ckTb_modptnext_30.Checked And if_selezionato Then
+                        If Me.ckTb_modptnext_30.Checked And non_acquistato Then
                             Me.ckTb_modptnext_30.Text = descrizione_mod & colore_stringa
                         Else
                             Me.ckTb_modptnext_30.Text = descrizione_mod
